@@ -393,7 +393,7 @@ Partial Public Class Frm_Menu
         LBL_Info_Tensione.Text = "- - - - -"
         ' The image path is built from Percorso_Software(). Image.FromFile keeps the bitmap file
         ' locked while the image is in use.
-        PictureBox_GSM.Image = Image.FromFile(Percorso_Software() + "Immagini\Signal_np.bmp")
+        PictureBox_GSM.Image = Image.FromFile(Percorso_Software() + "Immagini" + IO.Path.DirectorySeparatorChar + "Signal_np.bmp")
 
         TXT_Allarme.Text = ""
         TXT_AllarmeMAX.Text = ""
@@ -418,6 +418,25 @@ Partial Public Class Frm_Menu
         password = "12345"
         TXT_PasswordConfig.Text = password
 
+    End Sub
+
+    ''' <summary>
+    ''' Prepares the window at startup: paths, settings, texts, port lists and the disconnected state.
+    ''' </summary>
+    Private Sub Inizializza()
+        Path_Software = Percorso_Software()
+        Path_INI = Percorso_INI()
+        Path_Database = Percorso_Database()
+        Leggi_Config()
+        Lingua_Sistema.Leggi_File_Lingua()
+        Aggiorna_Lingua()
+        Aggiorna_COM()
+        CMB_COM.Text = COM_PORTA
+        CMB_Baud.Text = COM_BAUD
+        Menu_Config_Tecnico.Checked = MENU_TECNICO
+        StatusBar_COM.Text = MSG001
+        StatusBar_Connessione.Text = MSG002
+        Elimina_Tab()
     End Sub
 
     ''' <summary>

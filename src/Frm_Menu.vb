@@ -442,4 +442,9 @@ Partial Class Frm_Menu
     ''' </summary>
     Dim Funzione As String
 
+    ''' <summary>
+    ''' True while SerialPort1_DataReceived waits in ReadLine for the end of a line.
+    ''' </summary>
+    Dim Controllo_Buffer_Seriale As Boolean
+
 End Class

@@ -133,19 +133,19 @@ Partial Public Class Frm_Menu
                 Case 0
                     ' If the bitmap cannot be loaded the error is skipped, so the label on the
                     ' next line is still updated while the old icon stays.
-                    PictureBox_GSM.Image = Image.FromFile(Percorso_Software() & "Immagini\Signal_00.bmp")
+                    PictureBox_GSM.Image = Image.FromFile(Percorso_Software() & "Immagini" & IO.Path.DirectorySeparatorChar & "Signal_00.bmp")
                     LBL_Info_reteGSM.Text = MSG009
                 Case Is <= 25
-                    PictureBox_GSM.Image = Image.FromFile(Percorso_Software() & "Immagini\Signal_01.bmp")
+                    PictureBox_GSM.Image = Image.FromFile(Percorso_Software() & "Immagini" & IO.Path.DirectorySeparatorChar & "Signal_01.bmp")
                     LBL_Info_reteGSM.Text = MSG010 & " " & MEX_String_Num & "%"
                 Case Is <= 50
-                    PictureBox_GSM.Image = Image.FromFile(Percorso_Software() & "Immagini\Signal_02.bmp")
+                    PictureBox_GSM.Image = Image.FromFile(Percorso_Software() & "Immagini" & IO.Path.DirectorySeparatorChar & "Signal_02.bmp")
                     LBL_Info_reteGSM.Text = MSG010 & " " & MEX_String_Num & "%"
                 Case Is <= 75
-                    PictureBox_GSM.Image = Image.FromFile(Percorso_Software() & "Immagini\Signal_03.bmp")
+                    PictureBox_GSM.Image = Image.FromFile(Percorso_Software() & "Immagini" & IO.Path.DirectorySeparatorChar & "Signal_03.bmp")
                     LBL_Info_reteGSM.Text = MSG010 & " " & MEX_String_Num & "%"
                 Case Is <= 100
-                    PictureBox_GSM.Image = Image.FromFile(Percorso_Software() & "Immagini\Signal_04.bmp")
+                    PictureBox_GSM.Image = Image.FromFile(Percorso_Software() & "Immagini" & IO.Path.DirectorySeparatorChar & "Signal_04.bmp")
                     LBL_Info_reteGSM.Text = MSG010 & " " & MEX_String_Num & "%"
             End Select
 

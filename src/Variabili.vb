@@ -70,9 +70,9 @@ Module Variabili
     Function Percorso_Software() As String
 
         Dim path As String = Application.StartupPath
-        ' Mid starting at the last index returns the final character; a backslash is added so file
-        ' names can be appended, e.g. ...\App becomes ...\App\.
-        If Mid(path, path.Length) <> "\" Then path = path + "\"
+        ' Mid starting at the last index returns the final character; the directory separator is
+        ' added so file names can be appended, e.g. .../App becomes .../App/.
+        If Mid(path, path.Length) <> IO.Path.DirectorySeparatorChar Then path = path + IO.Path.DirectorySeparatorChar
         Return path
 
     End Function

@@ -14,6 +14,10 @@ Namespace My
             Me.MainForm = My.Forms.Frm_Menu
         End Sub
 
+        Protected Overrides Sub OnCreateSplashScreen()
+            Me.SplashScreen = My.Forms.Frm_Avvio
+        End Sub
+
     End Class
 
 End Namespace
