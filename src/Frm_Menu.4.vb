@@ -491,11 +491,11 @@ Partial Public Class Frm_Menu
         End If
     End Sub
 
-    Private Sub BT_ApriCOM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BT_ApriCOM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_ApriCOM.Click
         Call Apri_COM()
     End Sub
 
-    Private Sub TXT_LOG_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TXT_LOG_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TXT_LOG.TextChanged
         ' Past 32,000 characters the whole log is cleared rather than trimmed. Setting Text to ""
         ' raises TextChanged again, but the length is then 0, so it does not loop.
         If Me.TXT_LOG.Text.Length > 32000 Then
@@ -503,14 +503,14 @@ Partial Public Class Frm_Menu
         End If
     End Sub
 
-    Private Sub TXT_LOG_PassoPasso_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TXT_LOG_PassoPasso_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TXT_LOG_PassoPasso.TextChanged
         ' Same rule as the main log: past 32,000 characters the step-by-step log is wiped in full.
         If Me.TXT_LOG_PassoPasso.Text.Length > 32000 Then
             Me.TXT_LOG_PassoPasso.Text = ""
         End If
     End Sub
 
-    Private Sub BT_Pulisci_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BT_Pulisci_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_Pulisci.Click
         Me.TXT_LOG_PassoPasso.Text = ""
     End Sub
 

@@ -176,12 +176,12 @@ Partial Public Class Frm_Menu
 
     End Sub
 
-    Private Sub BT_Refresh_Click(sender As Object, e As EventArgs)
+    Private Sub BT_Refresh_Click(sender As Object, e As EventArgs) Handles BT_Refresh.Click
         ' Refresh Delle COM
         Aggiorna_COM()
     End Sub
 
-    Private Sub BT_Uscite_ManualeEsegui_Click(sender As Object, e As EventArgs)
+    Private Sub BT_Uscite_ManualeEsegui_Click(sender As Object, e As EventArgs) Handles BT_Uscite_ManualeEsegui.Click
         ' ****************************************************************
         ' COMPOSIZIONE DEL COMANDO PER GENERARE MANUALMENTE LE USCITE
         ' ****************************************************************
@@ -241,7 +241,7 @@ Partial Public Class Frm_Menu
         Operazione_In_Corso(True)
     End Sub
 
-    Private Sub BT_Uscite_ApricancelloEsegui_Click(sender As Object, e As EventArgs)
+    Private Sub BT_Uscite_ApricancelloEsegui_Click(sender As Object, e As EventArgs) Handles BT_Uscite_ApricancelloEsegui.Click
         ' ****************************************************************
         ' COMPOSIZIONE DEL COMANDO PER GENERARE MANUALMENTE USCITA TAC
         ' ****************************************************************
@@ -261,7 +261,7 @@ Partial Public Class Frm_Menu
         Operazione_In_Corso(True)
     End Sub
 
-    Private Sub BT_Uscite_RipristinoEsegui_Click(sender As Object, e As EventArgs)
+    Private Sub BT_Uscite_RipristinoEsegui_Click(sender As Object, e As EventArgs) Handles BT_Uscite_RipristinoEsegui.Click
         ' ****************************************************************
         ' CONFIGURAZIONE DEL RIPRISTINO AUTOMATICO DELLE USCITE
         ' ****************************************************************
@@ -282,7 +282,7 @@ Partial Public Class Frm_Menu
         Operazione_In_Corso(True)
     End Sub
 
-    Private Sub CHK_InOut_Ingresso_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CHK_InOut_Ingresso_CheckedChanged(sender As Object, e As EventArgs) Handles CHK_InOut_Ingresso.CheckedChanged
         ' ****************************************************************
         ' ABILITAZIONE E DISABILITAZIONE DELLA SCELTA INGRESSO E USCITA
         ' ****************************************************************
@@ -297,7 +297,7 @@ Partial Public Class Frm_Menu
         End If
     End Sub
 
-    Private Sub BT_InOut_Esegui_Click(sender As Object, e As EventArgs)
+    Private Sub BT_InOut_Esegui_Click(sender As Object, e As EventArgs) Handles BT_InOut_Esegui.Click
         ' ****************************************************************
         ' COMANDO PER IMPOSTARE IL RITARDO PER GLI ALLARMI DA INGRESSI
         ' ****************************************************************
@@ -322,7 +322,7 @@ Partial Public Class Frm_Menu
 
     End Sub
 
-    Private Sub BT_InOut_Stato_Esegui_Click(sender As Object, e As EventArgs)
+    Private Sub BT_InOut_Stato_Esegui_Click(sender As Object, e As EventArgs) Handles BT_InOut_Stato_Esegui.Click
         ' ****************************************************************
         ' COMANDO PER RICHIEDERE IL REPORT SU TUTTI GLI I/O
         ' ****************************************************************
@@ -349,7 +349,7 @@ Partial Public Class Frm_Menu
         Operazione_In_Corso(True)
     End Sub
 
-    Private Sub BT_Info_Reset_Click(sender As Object, e As EventArgs)
+    Private Sub BT_Info_Reset_Click(sender As Object, e As EventArgs) Handles BT_Info_Reset.Click
         ' ****************************************************************
         ' COMANDO PER RESETTARE IL DISPOSITIVO (PROCEDURA SOFT)
         ' ****************************************************************
@@ -373,7 +373,7 @@ Partial Public Class Frm_Menu
 
     End Sub
 
-    Private Sub BT_PasswordEsegui_Click(sender As Object, e As EventArgs)
+    Private Sub BT_PasswordEsegui_Click(sender As Object, e As EventArgs) Handles BT_PasswordEsegui.Click
         ' ****************************************************************
         ' COMANDO PER IMPOSTARE UNA NUOVA PASSWORD SUL DISPOSITIVO
         ' ****************************************************************
@@ -412,28 +412,28 @@ Partial Public Class Frm_Menu
         Richiedi_Credenziali()
     End Sub
 
-    Private Sub RD_Uscite_ManualeBistabileON_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub RD_Uscite_ManualeBistabileON_CheckedChanged(sender As Object, e As EventArgs) Handles RD_Uscite_ManualeBistabileON.CheckedChanged
         ' ****************************************************************
         ' ABILITAZIONE E DISABILITAZIONE SULLA CONFIGURAZIONE MANUALE USCITE DEL TEMPO SE ATTIVO IL MONOSTABILE
         ' ****************************************************************
         If RD_Uscite_ManualeMonostabile.Checked = True Then CMB_Uscite_ManualeTempo.Enabled = True Else CMB_Uscite_ManualeTempo.Enabled = False
     End Sub
 
-    Private Sub RD_Uscite_ManualeBistabileOFF_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub RD_Uscite_ManualeBistabileOFF_CheckedChanged(sender As Object, e As EventArgs) Handles RD_Uscite_ManualeBistabileOFF.CheckedChanged
         ' ****************************************************************
         ' ABILITAZIONE E DISABILITAZIONE SULLA CONFIGURAZIONE MANUALE USCITE DEL TEMPO SE ATTIVO IL MONOSTABILE
         ' ****************************************************************
         If RD_Uscite_ManualeMonostabile.Checked = True Then CMB_Uscite_ManualeTempo.Enabled = True Else CMB_Uscite_ManualeTempo.Enabled = False
     End Sub
 
-    Private Sub RD_Uscite_ManualeMonostabile_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub RD_Uscite_ManualeMonostabile_CheckedChanged(sender As Object, e As EventArgs) Handles RD_Uscite_ManualeMonostabile.CheckedChanged
         ' ****************************************************************
         ' ABILITAZIONE E DISABILITAZIONE SULLA CONFIGURAZIONE MANUALE USCITE DEL TEMPO SE ATTIVO IL MONOSTABILE
         ' ****************************************************************
         If RD_Uscite_ManualeMonostabile.Checked = True Then CMB_Uscite_ManualeTempo.Enabled = True Else CMB_Uscite_ManualeTempo.Enabled = False
     End Sub
 
-    Private Sub CHK_Uscite_RipristinoAttiva_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CHK_Uscite_RipristinoAttiva_CheckedChanged(sender As Object, e As EventArgs) Handles CHK_Uscite_RipristinoAttiva.CheckedChanged
         ' The two checkboxes are kept opposite. Setting Checked to the value it already has raises
         ' no CheckedChanged, so the calls between this handler and the Disattiva one stop after
         ' one round.
@@ -446,7 +446,7 @@ Partial Public Class Frm_Menu
         End If
     End Sub
 
-    Private Sub CHK_Uscite_RipristinoDisattiva_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CHK_Uscite_RipristinoDisattiva_CheckedChanged(sender As Object, e As EventArgs) Handles CHK_Uscite_RipristinoDisattiva.CheckedChanged
         ' This mirrors the Attiva handler. Unticking Disattiva ticks Attiva, so one of the two is
         ' always checked.
         If CHK_Uscite_RipristinoDisattiva.Checked = True Then
@@ -458,7 +458,7 @@ Partial Public Class Frm_Menu
         End If
     End Sub
 
-    Private Sub RD_Ingressi_TempoOsservazione_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub RD_Ingressi_TempoOsservazione_CheckedChanged(sender As Object, e As EventArgs) Handles RD_Ingressi_TempoOsservazione.CheckedChanged
         If RD_Ingressi_TempoOsservazione.Checked = True Then
             RD_Ingressi_TempoInibizione.Checked = False
             LBL_Ingressi_TempoTempo.Text = MSG146
@@ -468,7 +468,7 @@ Partial Public Class Frm_Menu
         End If
     End Sub
 
-    Private Sub RD_Ingressi_TempoInibizione_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub RD_Ingressi_TempoInibizione_CheckedChanged(sender As Object, e As EventArgs) Handles RD_Ingressi_TempoInibizione.CheckedChanged
         ' This decides from the Osservazione state, not from Inibizione's own state. The label
         ' therefore always follows Osservazione.
         If RD_Ingressi_TempoOsservazione.Checked = False Then
@@ -480,7 +480,7 @@ Partial Public Class Frm_Menu
         End If
     End Sub
 
-    Private Sub CHK_Ingressi_LogicaRichiedi_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CHK_Ingressi_LogicaRichiedi_CheckedChanged(sender As Object, e As EventArgs) Handles CHK_Ingressi_LogicaRichiedi.CheckedChanged
         ' While the request box is ticked, the alarm input and the three alarm-type options are
         ' locked. Unticking restores all four.
         If CHK_Ingressi_LogicaRichiedi.Checked = True Then

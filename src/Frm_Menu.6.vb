@@ -6,7 +6,7 @@ Partial Public Class Frm_Menu
     Inherits System.Windows.Forms.Form
 
     'Imposta gruppo "Ingressi" : Allarme
-    Private Sub BT_Ingressi_AllarmeEsegui_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BT_Ingressi_AllarmeEsegui_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_Ingressi_AllarmeEsegui.Click
         ' These defaults only survive when no level radio is checked. In that case "A" is sent and
         ' the log gets no state text.
         Dim tmp_Ingresso, Tmp_Livello As String
@@ -42,7 +42,7 @@ Partial Public Class Frm_Menu
     End Sub
 
     'Impostazioni gruppo "Ingressi" : Tempi di inibizione / Osservazione
-    Private Sub BT_Ingressi_TempoEsegui_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BT_Ingressi_TempoEsegui_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_Ingressi_TempoEsegui.Click
         Dim tmp_Ingresso As String = "1"
         Dim tmp_Tempo As String = ""
         tmp_Ingresso = CMB_Ingressi_TempoIngresso.Text
@@ -77,7 +77,7 @@ Partial Public Class Frm_Menu
     End Sub
 
     'Impostazioni gruppo Ingressi : Inibizione ripristino
-    Private Sub BT_Ingressi_RipristinoInibizione_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BT_Ingressi_RipristinoInibizione_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_Ingressi_RipristinoInibizione.Click
         Dim tmp_Ingresso, Tmp_Stato As String
         Dim tmp_Stato_Stringa As String = ""
         tmp_Ingresso = "1"
@@ -99,7 +99,7 @@ Partial Public Class Frm_Menu
     End Sub
 
     'Impostazioni gruppo Ingressi : SMS
-    Private Sub BT_Ingressi_SMSEsegui_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BT_Ingressi_SMSEsegui_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_Ingressi_SMSEsegui.Click
 
         Dim TMP_Ingresso, TMP_Stato As String
         Dim TMP_Messaggio As String
@@ -128,7 +128,7 @@ Partial Public Class Frm_Menu
 
 
     '   Impostazioni gruppo "Avvisi" : MASTER!
-    Private Sub BT_Avvisi_Esegui_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BT_Avvisi_Esegui_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_Avvisi_Esegui.Click
         ' This sends the same query as the Master "Richiedi" option and brings Tab_Master forward
         ' in the same way.
         comando = "*/" & password & "-NUM?/*"
@@ -139,7 +139,7 @@ Partial Public Class Frm_Menu
     End Sub
 
     'Impostazioni gruppo "Avvisi" : SMS
-    Private Sub BT_Avvisi_SMSEsegui_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BT_Avvisi_SMSEsegui_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_Avvisi_SMSEsegui.Click
         Dim SMS_Temp As String = ""
         ' The digits of the ticked boxes are appended in ascending order, so boxes 1, 3 and 8 give
         ' "-SMS138:ON". With no box ticked, the frame is "-SMS:ON" with no digits.
@@ -179,7 +179,7 @@ Partial Public Class Frm_Menu
     End Sub
 
     'Impostazioni gruppo "Avvisi" : CHIAMATA
-    Private Sub BT_Avvisi_ChiamataEsegui_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BT_Avvisi_ChiamataEsegui_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_Avvisi_ChiamataEsegui.Click
         Dim VOCE_Temp As String = ""
         ' This builds the digit list the same way as the SMS flags, for example boxes 2 and 5 give
         ' "-VOC25:OFF".
@@ -220,7 +220,7 @@ Partial Public Class Frm_Menu
 
 
     'Impostazioni gruppo "Avvisi" : STATO RETE ELETTRICA
-    Private Sub BT_Avvisi_ReteEsegui_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BT_Avvisi_ReteEsegui_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_Avvisi_ReteEsegui.Click
         Dim Tmp_Stato As String = ""
         Dim tmp_Stato_Stringa As String = ""
         If CHK_Avvisi_ReteRichiesta.Checked = True Then
@@ -251,7 +251,7 @@ Partial Public Class Frm_Menu
     ''' The combo is re-enabled only while Attiva is selected. Together with the handler below, this
     ''' keeps it enabled only when the query box is clear and Attiva is checked.
     ''' </summary>
-    Private Sub CHK_Avvisi_ReteRichiesta_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CHK_Avvisi_ReteRichiesta_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CHK_Avvisi_ReteRichiesta.CheckedChanged
         If CHK_Avvisi_ReteRichiesta.Checked = True Then
             RD_Avvisi_ReteAttiva.Enabled = False
             RD_Avvisi_ReteDisattiva.Enabled = False
@@ -262,7 +262,7 @@ Partial Public Class Frm_Menu
             If RD_Avvisi_ReteAttiva.Checked = True Then CMB_Avvisi_ReteAttiva.Enabled = True
         End If
     End Sub
-    Private Sub RD_Avvisi_ReteAttiva_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RD_Avvisi_ReteAttiva_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RD_Avvisi_ReteAttiva.CheckedChanged
         If RD_Avvisi_ReteAttiva.Checked = True Then
 
             ' This is skipped while a query is ticked, so picking Attiva cannot re-enable the
@@ -275,7 +275,7 @@ Partial Public Class Frm_Menu
 
 
     'Impostazioni gruppo "Avvisi" : ECHO
-    Private Sub BT_Avvisi_Echo_Esegui_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BT_Avvisi_Echo_Esegui_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_Avvisi_Echo_Esegui.Click
         If RD_Avvisi_Echo_Attiva.Checked = True Then
             ' Turning echo off sends the number "0". Any other value comes from the combo.
             comando = "*/" & password & "-ECHO:" & CMB_Avvisi_Echo_Numero.Text & "/*"
@@ -290,7 +290,7 @@ Partial Public Class Frm_Menu
     End Sub
 
     'Impostazioni gruppo "Avvisi" : Avvisi alla partenza
-    Private Sub BT_Avvisi_StartupON_Esegui_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BT_Avvisi_StartupON_Esegui_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_Avvisi_StartupON_Esegui.Click
         If RD_Avvisi_StartupAttiva.Checked = True Then
             ' The flag is appended with no colon: "-AVV1" for on, "-AVV0" for off.
             comando = "*/" & password & "-AVV1/*"
@@ -305,7 +305,7 @@ Partial Public Class Frm_Menu
     End Sub
 
     ' Impostazioni gruppo "Avvisi" : Testo avviso d'avviatura
-    Private Sub BT_Avvisi_StartupTesto_Esegui_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BT_Avvisi_StartupTesto_Esegui_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_Avvisi_StartupTesto_Esegui.Click
         Dim Tmp_Testo As String = ""
         ' An empty startup text sends nothing and shows the same notice as the input SMS text.
         If TXT_Avvisi_StartupTesto.Text.Length > 0 Then
@@ -321,11 +321,11 @@ Partial Public Class Frm_Menu
 
 
     'Impostazioni gruppo "Avvisi" :limite massimo di chiamate ripetute degli avvisi vocali
-    Private Sub CHK_Avvisi_LimiteChimate_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CHK_Avvisi_LimiteChimate_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CHK_Avvisi_LimiteChimate.CheckedChanged
         ' A ticked box means query mode, where no limit value is sent, so the combo is disabled.
         If CHK_Avvisi_LimiteChimate.Checked = True Then CMB_Avvisi_LimiteChimate.Enabled = False Else CMB_Avvisi_LimiteChimate.Enabled = True
     End Sub
-    Private Sub BT_Avvisi_LimiteChiamateEsegui_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BT_Avvisi_LimiteChiamateEsegui_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_Avvisi_LimiteChiamateEsegui.Click
         Dim TMP_StatoChiamate As String = ""
         If CHK_Avvisi_LimiteChimate.Checked = True Then
             comando = "*/" & password & "-CHI?/*"
@@ -342,7 +342,7 @@ Partial Public Class Frm_Menu
     End Sub
 
     'Impostazioni gruppo "Avvisi" :limite massimo di SMS inviabili automaticamente 
-    Private Sub BT_Avvisi_LimiteSMSEsegui_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BT_Avvisi_LimiteSMSEsegui_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_Avvisi_LimiteSMSEsegui.Click
         Dim TMP_IntervalloSMS As String = ""
         Dim TMP_Ingresso As String = ""
         ' This takes the third character of the combo text as the input number, so an item such as
@@ -356,7 +356,7 @@ Partial Public Class Frm_Menu
     End Sub
 
     'Impostazioni dei numeri di telefoni gruppo MASTER
-    Private Sub BT_NumeriTelefono_MasterEsegui_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BT_NumeriTelefono_MasterEsegui_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_NumeriTelefono_MasterEsegui.Click
         Dim TMP_Posizione As String = ""
         Dim TMP_Numero As String = ""
         Dim numeroerrato As Boolean = False
@@ -410,7 +410,7 @@ Partial Public Class Frm_Menu
     End Sub
 
     'Impostazioni dei numeri di telefoni gruppo APRICANCELLO
-    Private Sub BT_NumeriTelefono_ApricancelloEsegui_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BT_NumeriTelefono_ApricancelloEsegui_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_NumeriTelefono_ApricancelloEsegui.Click
         Dim TMP_Numero As String = ""
         Dim numeroerrato As Boolean = False
         Dim blocca As Boolean = False
@@ -462,7 +462,7 @@ Partial Public Class Frm_Menu
     ''' The three Master radio handlers share one body, so any change recomputes the whole state.
     ''' Deleting keeps only the position enabled, because the delete frame addresses a position.
     ''' </summary>
-    Private Sub RD_NumeriTelefono_MasterCanc_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RD_NumeriTelefono_MasterCanc_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RD_NumeriTelefono_MasterCanc.CheckedChanged
         If RD_NumeriTelefono_MasterMem.Checked = True Then 'scrittura
             TXT_NumeriTelefono_MasterNumero.Enabled = True
             TXT_NumeriTelefono_MasterNome.Enabled = True
@@ -479,7 +479,7 @@ Partial Public Class Frm_Menu
             CMB_NumeriTelefono_MasterPos.Enabled = False
         End If
     End Sub
-    Private Sub RD_NumeriTelefono_MasterMem_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RD_NumeriTelefono_MasterMem_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RD_NumeriTelefono_MasterMem.CheckedChanged
         If RD_NumeriTelefono_MasterMem.Checked = True Then 'scrittura
             TXT_NumeriTelefono_MasterNumero.Enabled = True
             TXT_NumeriTelefono_MasterNome.Enabled = True
@@ -496,7 +496,7 @@ Partial Public Class Frm_Menu
             CMB_NumeriTelefono_MasterPos.Enabled = False
         End If
     End Sub
-    Private Sub RD_NumeriTelefono_MasterRichiedi_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RD_NumeriTelefono_MasterRichiedi_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RD_NumeriTelefono_MasterRichiedi.CheckedChanged
         If RD_NumeriTelefono_MasterMem.Checked = True Then 'scrittura
             TXT_NumeriTelefono_MasterNumero.Enabled = True
             TXT_NumeriTelefono_MasterNome.Enabled = True
@@ -519,7 +519,7 @@ Partial Public Class Frm_Menu
     ''' The gate-opener handlers share one body. Deleting keeps the number enabled, because the
     ''' delete frame carries the number, but the name is disabled.
     ''' </summary>
-    Private Sub RD_NumeriTelefono_ApricancelloMem_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RD_NumeriTelefono_ApricancelloMem_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RD_NumeriTelefono_ApricancelloMem.CheckedChanged
         If RD_NumeriTelefono_ApricancelloMem.Checked = True Then 'scrittura
             TXT_NumeriTelefono_ApricancelloNumero.Enabled = True
             TXT_NumeriTelefono_ApricancelloNome.Enabled = True
@@ -533,7 +533,7 @@ Partial Public Class Frm_Menu
             TXT_NumeriTelefono_ApricancelloNome.Enabled = False
         End If
     End Sub
-    Private Sub RD_NumeriTelefono_ApricancelloCanc_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RD_NumeriTelefono_ApricancelloCanc_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RD_NumeriTelefono_ApricancelloCanc.CheckedChanged
         If RD_NumeriTelefono_ApricancelloMem.Checked = True Then 'scrittura
             TXT_NumeriTelefono_ApricancelloNumero.Enabled = True
             TXT_NumeriTelefono_ApricancelloNome.Enabled = True
@@ -547,7 +547,7 @@ Partial Public Class Frm_Menu
             TXT_NumeriTelefono_ApricancelloNome.Enabled = False
         End If
     End Sub
-    Private Sub RD_NumeriTelefono_ApricancelloRichiedi_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RD_NumeriTelefono_ApricancelloRichiedi_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RD_NumeriTelefono_ApricancelloRichiedi.CheckedChanged
         If RD_NumeriTelefono_ApricancelloMem.Checked = True Then 'scrittura
             TXT_NumeriTelefono_ApricancelloNumero.Enabled = True
             TXT_NumeriTelefono_ApricancelloNome.Enabled = True
@@ -563,10 +563,10 @@ Partial Public Class Frm_Menu
     End Sub
 
 
-    Private Sub BT_PulisciMaster_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BT_PulisciMaster_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_PulisciMaster.Click
         List_Master.Items.Clear()
     End Sub
-    Private Sub BT_PulisciApricancello_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BT_PulisciApricancello_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_PulisciApricancello.Click
         List_Apricancello.Items.Clear()
     End Sub
 
@@ -616,7 +616,7 @@ Partial Public Class Frm_Menu
         Configuratore_VELVATEC.Database.RS_Cancella(Configuratore_VELVATEC.Database.RS, Configuratore_VELVATEC.Database.CONN, "DELETE * FROM Utente WHERE Numero='" & Replace(NUM, "'", "''") & "'")
     End Function
 
-    Private Sub Database_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Database_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Database.Click
         ' The list form is shown modally, so this form waits until it is closed.
         Frm_Lista.ShowDialog()
     End Sub

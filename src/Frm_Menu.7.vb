@@ -10,7 +10,7 @@ Partial Public Class Frm_Menu
     ''' Sends the minimum temperature alarm threshold; the MAX handler below follows the same steps
     ''' with -ALLMAX and log entry 25.
     ''' </summary>
-    Private Sub BT_Allarmi_TemperaturaMIN_Esegui_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BT_Allarmi_TemperaturaMIN_Esegui_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BT_Allarmi_TemperaturaMIN_Esegui.Click
 
         Dim STR As String = CMB_Allarmi_TemperaturaMIN.Text
 
@@ -33,7 +33,7 @@ Partial Public Class Frm_Menu
         Call Operazione_In_Corso(True)
     End Sub
 
-    Private Sub BT_Allarmi_TemperaturaMAX_Esegui_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BT_Allarmi_TemperaturaMAX_Esegui_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BT_Allarmi_TemperaturaMAX_Esegui.Click
         Dim STR As String = CMB_Allarmi_TemperaturaMAX.Text
 
 
@@ -59,7 +59,7 @@ Partial Public Class Frm_Menu
     ''' Sets the operating mode as A, M or T from the combo index, or requests it with "FUN:?" when
     ''' the set option is not checked.
     ''' </summary>
-    Private Sub BT_Funzionamento_Modalita_Esegui_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BT_Funzionamento_Modalita_Esegui_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BT_Funzionamento_Modalita_Esegui.Click
         Dim STR1 As String = ""
         Dim STR As String = ""
 
@@ -95,7 +95,7 @@ Partial Public Class Frm_Menu
         Call Operazione_In_Corso(True)
     End Sub
 
-    Private Sub RD_Funzionamento_Modalita_Imposta_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RD_Funzionamento_Modalita_Imposta_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RD_Funzionamento_Modalita_Imposta.CheckedChanged
         If Me.RD_Funzionamento_Modalita_Imposta.Checked = True Then
             Me.CMB_Funzionamento_Modalita_Modo.Enabled = True
 
@@ -103,7 +103,7 @@ Partial Public Class Frm_Menu
             Me.CMB_Funzionamento_Modalita_Modo.Enabled = False
         End If
     End Sub
-    Private Sub RD_Funzionamento_Modalita_Richiedi_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RD_Funzionamento_Modalita_Richiedi_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RD_Funzionamento_Modalita_Richiedi.CheckedChanged
         ' Tests the Imposta button rather than its own, so both radio handlers produce the same
         ' state whichever one raised the event.
         If Me.RD_Funzionamento_Modalita_Imposta.Checked = True Then
@@ -114,7 +114,7 @@ Partial Public Class Frm_Menu
 
     End Sub
 
-    Private Sub BT_Funzionamento_Inibizione_Temp_Esegui_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BT_Funzionamento_Inibizione_Temp_Esegui_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BT_Funzionamento_Inibizione_Temp_Esegui.Click
         Dim STR As String = CMB_Funzionamento_Inibizione_Temp.Text
 
 
@@ -127,7 +127,7 @@ Partial Public Class Frm_Menu
         Call Operazione_In_Corso(True)
     End Sub
 
-    Private Sub BT_Funzionamento_Inibizione_Caldaia_Esegui_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BT_Funzionamento_Inibizione_Caldaia_Esegui_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BT_Funzionamento_Inibizione_Caldaia_Esegui.Click
         Dim STR As String = CMB_Funzionamento_Inibizione_Caldaia.Text
 
 
@@ -139,7 +139,7 @@ Partial Public Class Frm_Menu
         Call Operazione_In_Corso(True)
     End Sub
 
-    Private Sub BT_Funzionamento_Temperature_Azzera_Esegui_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BT_Funzionamento_Temperature_Azzera_Esegui_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BT_Funzionamento_Temperature_Azzera_Esegui.Click
 
 
         Comando = "*/" & password & "-TRES/*"
@@ -150,7 +150,7 @@ Partial Public Class Frm_Menu
         Call Operazione_In_Corso(True)
     End Sub
 
-    Private Sub BT_Funzionamento_Temperature_Mantenere_Esegui_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BT_Funzionamento_Temperature_Mantenere_Esegui_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BT_Funzionamento_Temperature_Mantenere_Esegui.Click
         Dim STR As String = CMB_Funzionamento_Temperature_Mantenere.Text
 
 
@@ -162,7 +162,7 @@ Partial Public Class Frm_Menu
         Call Operazione_In_Corso(True)
     End Sub
 
-    Private Sub BT_Funzionamento_Temperature_TempRilevata_Esegui_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BT_Funzionamento_Temperature_TempRilevata_Esegui_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BT_Funzionamento_Temperature_TempRilevata_Esegui.Click
 
         Comando = "*/" & password & "-TEMP:/*"
 
@@ -172,7 +172,7 @@ Partial Public Class Frm_Menu
         Call Operazione_In_Corso(True)
     End Sub
 
-    Private Sub BT_SMSAllarmi_Esegui_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BT_SMSAllarmi_Esegui_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BT_SMSAllarmi_Esegui.Click
 
         Dim STR As String = ""
         Dim STR1 As String = ""
@@ -227,7 +227,7 @@ Partial Public Class Frm_Menu
         End If
     End Sub
 
-    Private Sub BT_AttivaMonitor_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BT_AttivaMonitor_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BT_AttivaMonitor.Click
         Comando = "*/" & password & "-Ex/*"
 
         Call Invio_Comando_Seriale(Comando)
@@ -236,7 +236,7 @@ Partial Public Class Frm_Menu
         Call Operazione_In_Corso(True)
     End Sub
 
-    Private Sub BT_PasswordConfig_Conferma_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BT_PasswordConfig_Conferma_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BT_PasswordConfig_Conferma.Click
         ' Only five characters accepted by IsNumeric pass; any other input is ignored without a
         ' message, and the password changes only after Yes. Every later frame embeds the new
         ' value.
@@ -248,7 +248,7 @@ Partial Public Class Frm_Menu
         End If
     End Sub
 
-    Private Sub RD_DTMF_Attivazione_Imposta_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RD_DTMF_Attivazione_Imposta_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RD_DTMF_Attivazione_Imposta.CheckedChanged
         If Me.RD_DTMF_Attivazione_Imposta.Checked = True Then
             Me.BT_DTMF_Attivazione_Esegui1.Enabled = True
             Me.BT_DTMF_Attivazione_Esegui2.Enabled = True
@@ -260,7 +260,7 @@ Partial Public Class Frm_Menu
 
         End If
     End Sub
-    Private Sub RD_DTMF_Attivazione_Richiedi_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RD_DTMF_Attivazione_Richiedi_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RD_DTMF_Attivazione_Richiedi.CheckedChanged
         ' Same pattern as the mode radios: both handlers test the Imposta button.
         If Me.RD_DTMF_Attivazione_Imposta.Checked = True Then
 
@@ -275,7 +275,7 @@ Partial Public Class Frm_Menu
 
     End Sub
 
-    Private Sub BT_DTMF_Attivazione_Esegui1_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BT_DTMF_Attivazione_Esegui1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BT_DTMF_Attivazione_Esegui1.Click
         Dim STR1 As String = "1"
         Dim STR2 As String = CMB_DTMF_Attivazione_Tempo1.Text
 
@@ -289,7 +289,7 @@ Partial Public Class Frm_Menu
         Call Operazione_In_Corso(True)
     End Sub
 
-    Private Sub BT_DTMF_Attivazione_Esegui2_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BT_DTMF_Attivazione_Esegui2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BT_DTMF_Attivazione_Esegui2.Click
         Dim STR1 As String = "2"
         Dim STR2 As String = CMB_DTMF_Attivazione_Tempo2.Text
 
@@ -302,7 +302,7 @@ Partial Public Class Frm_Menu
         Call Operazione_In_Corso(True)
     End Sub
 
-    Private Sub BT_DTMF_Attivazione_Richiesta_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BT_DTMF_Attivazione_Richiesta_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BT_DTMF_Attivazione_Richiesta.Click
 
 
         Comando = "*/" & password & "-TIM?/*"
@@ -314,7 +314,7 @@ Partial Public Class Frm_Menu
 
     End Sub
 
-    Private Sub BT_DTMF_Password_Esegui_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BT_DTMF_Password_Esegui_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BT_DTMF_Password_Esegui.Click
         Dim STR As String
 
         If CHK_DTMF_Password_ON.Checked = True Then
@@ -333,7 +333,7 @@ Partial Public Class Frm_Menu
         Call Operazione_In_Corso(True)
     End Sub
 
-    Private Sub CHK_DTMF_Password_ON_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CHK_DTMF_Password_ON_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CHK_DTMF_Password_ON.CheckedChanged
         ' The ON/OFF pair always leaves exactly one box checked. Setting the other box raises its
         ' handler, which writes this box's current value back; Checked raises no event when the
         ' value is unchanged, so the exchange stops there.
@@ -343,7 +343,7 @@ Partial Public Class Frm_Menu
             CHK_DTMF_Password_OFF.Checked = True
         End If
     End Sub
-    Private Sub CHK_DTMF_Password_OFF_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CHK_DTMF_Password_OFF_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CHK_DTMF_Password_OFF.CheckedChanged
         If CHK_DTMF_Password_OFF.Checked = True Then
             CHK_DTMF_Password_ON.Checked = False
         Else
@@ -351,7 +351,7 @@ Partial Public Class Frm_Menu
         End If
     End Sub
 
-    Private Sub CHK_DTMF_Filtro_ON_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CHK_DTMF_Filtro_ON_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CHK_DTMF_Filtro_ON.CheckedChanged
         ' Same mutual exclusion as the password pair: exactly one of ON/OFF stays checked.
         If CHK_DTMF_Filtro_ON.Checked = True Then
             CHK_DTMF_Filtro_OFF.Checked = False
@@ -359,7 +359,7 @@ Partial Public Class Frm_Menu
             CHK_DTMF_Filtro_OFF.Checked = True
         End If
     End Sub
-    Private Sub CHK_DTMF_Filtro_OFF_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CHK_DTMF_Filtro_OFF_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CHK_DTMF_Filtro_OFF.CheckedChanged
         If CHK_DTMF_Filtro_OFF.Checked = True Then
             CHK_DTMF_Filtro_ON.Checked = False
         Else
@@ -368,7 +368,7 @@ Partial Public Class Frm_Menu
     End Sub
 
 
-    Private Sub BT_DTMF_Filtro_Esegui_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BT_DTMF_Filtro_Esegui_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BT_DTMF_Filtro_Esegui.Click
         Dim STR As String
         If CHK_DTMF_Filtro_ON.Checked = True Then
             Comando = "*/" & password & "-FIL1/*"
@@ -386,7 +386,7 @@ Partial Public Class Frm_Menu
         Call Operazione_In_Corso(True)
     End Sub
 
-    Private Sub CHK_MasterSlave_Richiesta_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CHK_MasterSlave_Richiesta_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CHK_MasterSlave_Richiesta.CheckedChanged
         If CHK_MasterSlave_Richiesta.Checked = True Then
             CMB_MasterSlave_Tipo.Enabled = False
         Else
@@ -395,7 +395,7 @@ Partial Public Class Frm_Menu
 
     End Sub
 
-    Private Sub BT_MasterSlave_Tipo_Esegui_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BT_MasterSlave_Tipo_Esegui_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BT_MasterSlave_Tipo_Esegui.Click
         Dim STR As String
 
         If CHK_MasterSlave_Richiesta.Checked = True Then
@@ -423,7 +423,7 @@ Partial Public Class Frm_Menu
         Call Operazione_In_Corso(True)
     End Sub
 
-    Private Sub CHK_MasterSlave_Tempo_Richiesta_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CHK_MasterSlave_Tempo_Richiesta_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CHK_MasterSlave_Tempo_Richiesta.CheckedChanged
         If CHK_MasterSlave_Tempo_Richiesta.Checked = True Then
             CMB_MasterSlave_Tempo.Enabled = False
         Else
@@ -431,7 +431,7 @@ Partial Public Class Frm_Menu
         End If
     End Sub
 
-    Private Sub BT_MasterSlave_Tempo_Esegui_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BT_MasterSlave_Tempo_Esegui_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BT_MasterSlave_Tempo_Esegui.Click
 
         If CHK_MasterSlave_Tempo_Richiesta.Checked = True Then
             Comando = "*/" & password & "-ATT?/*"
@@ -451,7 +451,7 @@ Partial Public Class Frm_Menu
         Call Operazione_In_Corso(True)
     End Sub
 
-    Private Sub BT_MasterSlave_TempoUscita_Esegui_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BT_MasterSlave_TempoUscita_Esegui_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BT_MasterSlave_TempoUscita_Esegui.Click
         Dim STR As String = CMB_MasterSlave_TempoUscita.Text
 
         Comando = "*/" & password & "-TAC:" & STR & "/*"
@@ -462,7 +462,7 @@ Partial Public Class Frm_Menu
         Call Operazione_In_Corso(True)
     End Sub
 
-    Private Sub CHK_Ingressi_TempoRichiedi_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CHK_Ingressi_TempoRichiedi_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CHK_Ingressi_TempoRichiedi.CheckedChanged
         If CHK_Ingressi_TempoRichiedi.Checked = True Then
             CMB_Ingressi_TempoTempo.Enabled = False
             CMB_Ingressi_TempoIngresso.Enabled = False
@@ -476,7 +476,7 @@ Partial Public Class Frm_Menu
         End If
     End Sub
 
-    Private Sub BT_LOG_esteso_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BT_LOG_esteso_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BT_LOG_esteso.Click
         Frm_LOG.Show()
 
         LOG_Esteso = True
@@ -485,11 +485,11 @@ Partial Public Class Frm_Menu
         BT_LOG_esteso.Enabled = False
     End Sub
 
-    Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tool_Info.Click
         Frm_About.ShowDialog()
     End Sub
 
-    Private Sub Tool_Esci_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Tool_Esci_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tool_Esci.Click
         Me.Close()
 
     End Sub
@@ -498,7 +498,7 @@ Partial Public Class Frm_Menu
     ''' Saves a name for the number being edited: updates the row when Cerca_Database finds it,
     ''' inserts otherwise, then resets the edit controls and refreshes the names.
     ''' </summary>
-    Private Sub BT_Salva_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BT_Salva_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_Salva.Click
         Dim R As Boolean
         Dim Ris As Integer
         Dim NOME As String = ""
@@ -553,7 +553,7 @@ Partial Public Class Frm_Menu
         Aggiorna_Lista_Master()
     End Sub
 
-    Private Sub Tool_Associa_Click(ByVal sender As Object, e As System.EventArgs)
+    Private Sub Tool_Associa_Click(ByVal sender As Object, e As System.EventArgs) Handles Tool_Associa.Click
         Funzione = "MODIFICA"
 
         ' Reached only with a selection, since Tool_Associa is disabled when nothing is selected.
@@ -566,7 +566,7 @@ Partial Public Class Frm_Menu
         BT_Annulla.Enabled = True
         BT_Salva.Enabled = True
     End Sub
-    Private Sub BT_Annulla_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BT_Annulla_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_Annulla.Click
         TXT_Nome.Text = ""
         TXT_Numero.Text = ""
         TXT_Nome.Enabled = False
@@ -618,7 +618,7 @@ Partial Public Class Frm_Menu
         Next
     End Sub
 
-    Private Sub List_Master_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub List_Master_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles List_Master.SelectedIndexChanged
         If List_Master.SelectedItems.Count = 0 Then
             Tool_Associa.Enabled = False
         Else
@@ -640,7 +640,7 @@ Partial Public Class Frm_Menu
         BT_Salva.Enabled = False
     End Sub
 
-    Private Sub List_Apricancello_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub List_Apricancello_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles List_Apricancello.SelectedIndexChanged
         If List_Apricancello.SelectedItems.Count = 0 Then
             Tool_AssociaApricancello.Enabled = False
         Else
@@ -659,7 +659,7 @@ Partial Public Class Frm_Menu
         BT_AnnullaApricancello.Enabled = False
         BT_SalvaApricancello.Enabled = False
     End Sub
-    Private Sub BT_AnnullaApricancello_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BT_AnnullaApricancello_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_AnnullaApricancello.Click
         TXT_NomeApricancello.Text = ""
         TXT_NumeroApricancello.Text = ""
         TXT_NomeApricancello.Enabled = False
@@ -670,7 +670,7 @@ Partial Public Class Frm_Menu
 
         Funzione = ""
     End Sub
-    Private Sub BT_SalvaApricancello_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BT_SalvaApricancello_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_SalvaApricancello.Click
         Dim R As Boolean
         Dim Ris As Integer
         Dim NOME As String = ""
@@ -758,7 +758,7 @@ Partial Public Class Frm_Menu
         Next
     End Sub
 
-    Private Sub Tool_AssociaApricancello_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Tool_AssociaApricancello_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tool_AssociaApricancello.Click
         Funzione = "MODIFICA"
 
         TXT_NumeroApricancello.Text = List_Apricancello.SelectedItems(0).SubItems(0).Text
@@ -770,7 +770,7 @@ Partial Public Class Frm_Menu
         BT_SalvaApricancello.Enabled = True
     End Sub
 
-    Private Sub CHK_Info_MonitorSeriale_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CHK_Info_MonitorSeriale_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CHK_Info_MonitorSeriale.CheckedChanged
         Call MonitorSeriale_OnOff()
     End Sub
 
@@ -794,12 +794,12 @@ Partial Public Class Frm_Menu
         ' The status text is reset in both branches.
         StatusBar_Connessione.Text = Lingua_Sistema.MSG002
     End Sub
-    Private Sub BT_Info_ForzaPC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BT_Info_ForzaPC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_Info_ForzaPC.Click
         ' Only the flag is cleared; no frame is sent and CHK_Info_MonitorSeriale keeps its check
         ' state.
         MONITOR_SERIALE = False
     End Sub
-    Private Sub BT_Info_ForzaPCExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BT_Info_ForzaPCExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_Info_ForzaPCExit.Click
         Comando = "*/" & password & "-EXIT/*"
 
         Call Aggiorna_LOG(58, "")
@@ -807,7 +807,7 @@ Partial Public Class Frm_Menu
         Call Operazione_In_Corso(True)
     End Sub
 
-    Private Sub Menu_Config_Tecnico_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Menu_Config_Tecnico_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu_Config_Tecnico.Click
         MENU_TECNICO = Menu_Config_Tecnico.Checked
 
         Scrivi_INI(Path_INI, "MENU", "Tecnico", MENU_TECNICO)
@@ -823,7 +823,7 @@ Partial Public Class Frm_Menu
         End If
     End Sub
 
-    Private Sub CMB_Baud_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CMB_Baud_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMB_Baud.SelectedIndexChanged
         COM_BAUD = CMB_Baud.Text
         Scrivi_INI(Path_INI, "COM", "Baud", COM_BAUD)
     End Sub

@@ -368,7 +368,7 @@ Partial Public Class Frm_Menu
     ''' Opens the language dialog modally, through the form's default instance, so this handler
     ''' waits until the dialog closes. It does not call Aggiorna_Lingua itself afterwards.
     ''' </summary>
-    Private Sub Menu_Config_Lingua_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Menu_Config_Lingua_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu_Config_Lingua.Click
         'Carica form Lingua
         Frm_Lingua.ShowDialog()
     End Sub
@@ -378,7 +378,7 @@ Partial Public Class Frm_Menu
     ''' RD_MancanzaAlim_ReteAttiva is checked. Any other state, including neither radio button
     ''' checked, sends "0" with the MSG139 text.
     ''' </summary>
-    Private Sub BT_MancanzaAlim_Rete_Esegui_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BT_MancanzaAlim_Rete_Esegui_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_MancanzaAlim_ReteOnOff_Esegui.Click
         Dim Testo As String = ""
         Dim Dato As String = ""
 
@@ -408,7 +408,7 @@ Partial Public Class Frm_Menu
 
     End Sub
 
-    Private Sub BT_MancanzaAlim_ReteRichiedi_Esegui_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BT_MancanzaAlim_ReteRichiedi_Esegui_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_MancanzaAlim_ReteRichiedi_Esegui.Click
         Dim Testo As String = ""
         Dim Dato As String = ""
 
