@@ -818,7 +818,7 @@ Partial Public Class Frm_Menu
                 If rx_seriale.Length >= 7 Then
                     ' Both "VELVATEC" and "(VELVATEC" lines identify the device. MEX_PC is reset and the
                     ' whole line goes to Aggiorna_Dispositivo.
-                    If Mid(rx_seriale, 1, 3) = "VELVATEC" Or Mid(rx_seriale, 1, 4) = "(VELVATEC" Then
+                    If Mid(rx_seriale, 1, 8) = "VELVATEC" Or Mid(rx_seriale, 1, 9) = "(VELVATEC" Then
                         MEX_PC = 0
                         dato_temp = Mid(rx_seriale, 1)
 

@@ -23,22 +23,52 @@ Module Programma
         Return f
     End Function
 
+    ''' <summary>The unit stand-in of the running test, if any.</summary>
+    Public Unita As UnitaDiProva
+
+    ''' <summary>Starts the program beside a unit of that model, opens COM1 and waits until the unit is identified.</summary>
+    Public Function Connetti(modello As String, Optional firmware As String = "5.0") As Frm_Menu
+        Dim f = Avvia()
+        Unita = New UnitaDiProva(modello, firmware)
+        f.BT_Refresh.PerformClick()
+        f.CMB_COM.Text = "COM1"
+        f.BT_ApriCOM.PerformClick()
+        Attendi(Function() f.TXT_Modello.Text = modello AndAlso f.ProgressBar.Value = 0, 20)
+        Return f
+    End Function
+
     Public Sub Chiudi()
+        For Each f In Application.OpenForms.OfType(Of Frm_Menu).ToList()
+            ' Lines already read reach the window through Invoke: they are handled before it goes.
+            f.SerialPort1.Close()
+            Aspetta(0.3)
+        Next
+        If Unita IsNot Nothing Then Unita.Dispose()
+        Unita = Nothing
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If f IsNot Programma_My.Forms.Frm_Menu Then f.Dispose()
+            f.Dispose()
         Next
         Programma_My.Forms.Frm_Menu = Nothing
         Application.DoEvents()
+        ' What a new start of the program finds.
+        MONITOR_SERIALE = False : MONITOR_STATO = False : Disp_Rilevato = False : richiesto_nome = False
+        MEX_PC = 0 : id_comando = 0 : TIMEOUT = 40 : T_Richiesta = False : memorizza_master_chiamata = False
     End Sub
 
     ''' <summary>Pumps messages until the condition holds; fails after the timeout.</summary>
     Public Sub Attendi(condizione As Func(Of Boolean), Optional secondi As Integer = 10)
         Dim fine As DateTime = Now.AddSeconds(secondi)
         Do Until condizione()
-            If Now > fine Then Throw New TimeoutException("Condizione non raggiunta")
+            If Now > fine Then Throw New TimeoutException("Condizione non raggiunta: " & Programma_My.Forms.Frm_Menu.TXT_LOG_PassoPasso.Text & " | " & Programma_My.Forms.Frm_Menu.TXT_LOG.Text)
             Application.DoEvents()
             Threading.Thread.Sleep(10)
         Loop
+    End Sub
+
+    ''' <summary>Pumps messages for that many seconds.</summary>
+    Public Sub Aspetta(secondi As Double)
+        Dim fine As DateTime = Now.AddSeconds(secondi)
+        Attendi(Function() Now >= fine, CInt(secondi) + 2)
     End Sub
 
     ''' <summary>
