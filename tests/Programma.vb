@@ -82,7 +82,13 @@ Module Programma
                 Dim f As T = Application.OpenForms.OfType(Of T).LastOrDefault(Function(x) x.Visible)
                 If f Is Nothing Then Return
                 timer.Dispose()
-                azione(f)
+                Try
+                    azione(f)
+                Catch ex As Exception
+                    ' The dialog is closed, so that the test goes on to fail on what it did not get.
+                    Console.WriteLine(ex)
+                    f.Close()
+                End Try
             End Sub
         timer.Start()
     End Sub
@@ -94,12 +100,13 @@ Module Programma
     Public Sub Rispondi(pulsante As String, Optional testi As List(Of String) = Nothing)
         QuandoAperta(Of Form)(
             Sub(f)
-                If f.GetType().Name <> "MessageBoxForm" Then
+                Dim b = f.Controls.OfType(Of Button).FirstOrDefault(Function(x) x.Text.Replace("&", "") = pulsante)
+                If f.GetType().Name <> "MessageBoxForm" OrElse b Is Nothing Then
                     Rispondi(pulsante, testi)
                     Return
                 End If
                 If testi IsNot Nothing Then testi.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
-                f.Controls.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = pulsante).PerformClick()
+                b.PerformClick()
             End Sub)
     End Sub
 
