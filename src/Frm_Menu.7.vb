@@ -723,7 +723,7 @@ Partial Public Class Frm_Menu
     End Sub
 
     ''' <summary>
-    ''' Same rebuild as Aggiorna_Lista_Master, except that the numbers are read from column 0.
+    ''' Same rebuild as Aggiorna_Lista_Master over the rows listed, whose columns are number and name.
     ''' </summary>
     Private Sub Aggiorna_Lista_Apricancello()
 
@@ -732,12 +732,14 @@ Partial Public Class Frm_Menu
         Dim TMP_NUM(10), TMP_NOME As String
         Dim Nome As String
         Dim CHIAVE As Integer
+        Dim righe As Integer = List_Apricancello.Items.Count
 
         Nome = ""
         CHIAVE = 0
 
         'Acquisizione numeri presenti in lista
-        For INDICE = 0 To 7
+        ReDim TMP_NUM(righe)
+        For INDICE = 0 To righe - 1
             TMP_NUM(INDICE) = List_Apricancello.Items(INDICE).SubItems.Item(0).Text
         Next
 
@@ -745,15 +747,14 @@ Partial Public Class Frm_Menu
         List_Apricancello.Items.Clear()
 
         'Visualizzo in lista i numeri inseriti e i relativi nomi
-        For INDICE = 0 To 7
+        For INDICE = 0 To righe - 1
             TMP_NOME = TMP_NUM(INDICE)
 
             Nome = ""
 
             Call Cerca_Database(TMP_NOME, Nome)
 
-            x = List_Apricancello.Items.Add(CStr(INDICE + 1))
-            x.SubItems.Add(TMP_NOME)
+            x = List_Apricancello.Items.Add(TMP_NOME)
             x.SubItems.Add(Nome)
         Next
     End Sub

@@ -55,7 +55,8 @@ Namespace Global.System.IO.Ports
                 ricevuti.Clear()
             End SyncLock
             client = nuovo
-            Dim lettore As New Thread(Sub() Leggi(nuovo)) With {.IsBackground = True}
+            Dim flusso = nuovo.GetStream()
+            Dim lettore As New Thread(Sub() Leggi(nuovo, flusso)) With {.IsBackground = True}
             lettore.Start()
         End Sub
 
@@ -91,11 +92,11 @@ Namespace Global.System.IO.Ports
         End Function
 
         ''' <summary>Raises DataReceived once for each line that arrives, as a slow line does.</summary>
-        Private Sub Leggi(ByVal connessione As TcpClient)
+        Private Sub Leggi(ByVal connessione As TcpClient, ByVal flusso As NetworkStream)
             Dim buffer(1023) As Byte
             Try
                 Do
-                    Dim letti = connessione.GetStream().Read(buffer, 0, buffer.Length)
+                    Dim letti = flusso.Read(buffer, 0, buffer.Length)
                     If letti = 0 Then Exit Do
                     Dim testo = Encoding.ASCII.GetString(buffer, 0, letti)
                     SyncLock ricevuti

@@ -17,6 +17,12 @@ Module Programma
     ''' <summary>Closes the running window without its exit question, and starts it again.</summary>
     Public Function Avvia() As Frm_Menu
         Chiudi()
+        If guardiano Is Nothing Then
+            ' A message box that no test answers is closed after a while, so that a run cannot hang.
+            guardiano = New Timer With {.Interval = 1000}
+            AddHandler guardiano.Tick, Sub() Sorveglia()
+            guardiano.Start()
+        End If
         Dim f As Frm_Menu = Programma_My.Forms.Frm_Menu
         f.Show()
         Attendi(Function() f.Visible)
@@ -36,6 +42,26 @@ Module Programma
         Attendi(Function() f.TXT_Modello.Text = modello AndAlso f.ProgressBar.Value = 0, 20)
         Return f
     End Function
+
+    ''' <summary>Presses the button and waits until the unit's reply ends the busy state.</summary>
+    Public Sub Premi(pulsante As Button)
+        ' The page that holds it is chosen first, as a user would: a hidden button does not click.
+        Dim c As Control = pulsante
+        Do Until c Is Nothing
+            If TypeOf c Is TabPage Then CType(c.Parent, TabControl).SelectedTab = CType(c, TabPage)
+            c = c.Parent
+        Loop
+        pulsante.PerformClick()
+        Dim f = Programma_My.Forms.Frm_Menu
+        Attendi(Function() Not f.Timer_Invio.Enabled AndAlso f.ProgressBar.Value = 0)
+        ' The program sends a command again while it waits, and the unit answers each time: the
+        ' answers still on their way are let in before the next command, as at a user's pace.
+        Dim lunghezza = -1, quieto = Now
+        Attendi(Function()
+                    If f.TXT_LOG.TextLength <> lunghezza Then lunghezza = f.TXT_LOG.TextLength : quieto = Now
+                    Return Now - quieto > TimeSpan.FromSeconds(0.8)
+                End Function)
+    End Sub
 
     Public Sub Chiudi()
         For Each f In Application.OpenForms.OfType(Of Frm_Menu).ToList()
@@ -93,22 +119,41 @@ Module Programma
         timer.Start()
     End Sub
 
+    Private ReadOnly risposti As New HashSet(Of Form)
+    Private guardiano As Timer
+    Private ReadOnly visti As New Dictionary(Of Form, DateTime)
+
+    Private Sub Sorveglia()
+        For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name = "MessageBoxForm" AndAlso x.Visible).ToList()
+            If Not visti.ContainsKey(f) Then visti(f) = Now
+            If Now - visti(f) > TimeSpan.FromSeconds(15) Then
+                Console.WriteLine("Messaggio senza risposta: " & CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
+                f.Close()
+            End If
+        Next
+    End Sub
+
     ''' <summary>
-    ''' Answers the next message box by pressing the button with that caption ("Yes", "No", "OK");
+    ''' Answers the next message box that has a button with that caption ("Yes", "No", "OK");
     ''' the text of the message is added to the list.
     ''' </summary>
     Public Sub Rispondi(pulsante As String, Optional testi As List(Of String) = Nothing)
-        QuandoAperta(Of Form)(
-            Sub(f)
-                Dim b = f.Controls.OfType(Of Button).FirstOrDefault(Function(x) x.Text.Replace("&", "") = pulsante)
-                If f.GetType().Name <> "MessageBoxForm" OrElse b Is Nothing Then
-                    Rispondi(pulsante, testi)
-                    Return
-                End If
-                If testi IsNot Nothing Then testi.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
-                b.PerformClick()
-            End Sub)
+        Dim attesa As New Timer With {.Interval = 50}
+        AddHandler attesa.Tick, Sub() If Risposta(pulsante, testi) Then attesa.Dispose()
+        attesa.Start()
     End Sub
+
+    Private Function Risposta(pulsante As String, testi As List(Of String)) As Boolean
+        For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name = "MessageBoxForm" AndAlso x.Visible AndAlso Not risposti.Contains(x)).ToList()
+            Dim b = f.Controls.OfType(Of Button).FirstOrDefault(Function(x) x.Text.Replace("&", "") = pulsante)
+            If b Is Nothing Then Continue For
+            risposti.Add(f)
+            If testi IsNot Nothing Then testi.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
+            b.PerformClick()
+            Return True
+        Next
+        Return False
+    End Function
 
     ''' <summary>Raises a protected On... event method of a control, as the user's action does.</summary>
     Public Sub Solleva(controllo As Object, metodo As String, e As EventArgs)
