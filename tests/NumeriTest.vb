@@ -19,11 +19,7 @@ Public Class NumeriTest
     End Function
 
     Private Function Nome(numero As String) As String
-        Dim trovato As String = ""
-        Database.Conn_Crea(Database.CONN)
-        Database.Conn_Percorso(Database.CONN, Path_Database)
-        Database.RS_Cerca(Database.RS, Database.CONN, "SELECT * FROM Utente WHERE Numero='" & numero & "'", trovato)
-        Return trovato
+        Return RubricaTest.Leggi("SELECT * FROM Utente WHERE Numero='" & numero & "'")
     End Function
 
     <Fact>

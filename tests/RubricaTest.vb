@@ -30,12 +30,17 @@ Public Class RubricaTest
         Return f
     End Function
 
-    Private Function Id(numero As String) As String
+    ''' <summary>The second column of the last row that the query finds, read as the program reads it.</summary>
+    Public Shared Function Leggi(sql As String) As String
         Dim testo As String = ""
         Database.Conn_Crea(Database.CONN)
         Database.Conn_Percorso(Database.CONN, Path_Database)
-        Database.RS_Cerca(Database.RS, Database.CONN, "SELECT Numero, CAST(ID AS TEXT) FROM Utente WHERE Numero='" & numero & "'", testo)
+        Database.RS_Cerca(Database.RS, Database.CONN, sql, testo)
         Return testo
+    End Function
+
+    Private Function Id(numero As String) As String
+        Return Leggi("SELECT Numero, CAST(ID AS TEXT) FROM Utente WHERE Numero='" & numero & "'")
     End Function
 
     <Fact>
