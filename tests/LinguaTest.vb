@@ -6,7 +6,7 @@ Public Class LinguaTest
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Chiudi()
-        Scrivi_INI(Percorso("Impostazioni.ini"), "LINGUA", "Linguaggio", "Italian")
+        Scrivi_INI(Percorso_INI(), "LINGUA", "Linguaggio", "Italian")
     End Sub
 
     Private Sub Scegli(f As Frm_Menu, lingua As String)
@@ -22,7 +22,7 @@ Public Class LinguaTest
     <Fact>
     Sub Inglese_scelto_vale_dal_nuovo_avvio_e_Italiano_lo_riporta()
         Scegli(Avvia(), "English")
-        Assert.Contains("Linguaggio=English", File.ReadAllText(Percorso("Impostazioni.ini")))
+        Assert.Contains("Linguaggio=English", File.ReadAllText(Percorso_INI()))
         Dim f = Avvia()
         Assert.Equal({"Information", "Connect", "COM Port Closed", "No device detected", "Settings"},
                      {f.Tab_Info.Text, f.BT_ApriCOM.Text, f.StatusBar_COM.Text, f.StatusBar_Connessione.Text, f.Tool_Configura.Text})
@@ -33,7 +33,7 @@ Public Class LinguaTest
         Assert.Equal({"Informazioni", "Connetti"}, {f.Tab_Info.Text, f.BT_ApriCOM.Text})
 
         ' A language without its file falls back to Italian.
-        Scrivi_INI(Percorso("Impostazioni.ini"), "LINGUA", "Linguaggio", "Deutsch")
+        Scrivi_INI(Percorso_INI(), "LINGUA", "Linguaggio", "Deutsch")
         f = Avvia()
         Assert.Equal("Informazioni", f.Tab_Info.Text)
         Assert.Equal("Italian", Lingua_Sistema.Lingua)

@@ -48,11 +48,10 @@ Public Class MenuTest
         Try
             f.Menu_Config_Tecnico.PerformClick()
             Assert.True(f.CHK_Info_MonitorSeriale.Visible)
-            Assert.Contains("Tecnico=True", File.ReadAllText(Percorso("Impostazioni.ini")))
+            Assert.Contains("Tecnico=True", File.ReadAllText(Percorso_INI()))
             Assert.True(Avvia().Menu_Config_Tecnico.Checked)
         Finally
-            MENU_TECNICO = False
-            Scrivi_INI(Percorso("Impostazioni.ini"), "MENU", "Tecnico", "False")
+            Togli_Funzioni_Tecnico()
         End Try
     End Sub
 
@@ -60,7 +59,7 @@ Public Class MenuTest
     Sub La_scelta_del_baud_si_salva()
         Dim f = Avvia()
         f.CMB_Baud.SelectedIndex = 4
-        Assert.Contains("Baud=38400", File.ReadAllText(Percorso("Impostazioni.ini")))
+        Assert.Contains("Baud=38400", File.ReadAllText(Percorso_INI()))
         f.CMB_Baud.Text = "9600"
     End Sub
 

@@ -1,4 +1,3 @@
-Imports System.IO
 Imports Programma_My = Configuratore_VELVATEC.My.MyProject
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
@@ -10,9 +9,11 @@ Module Programma
 
     Public ReadOnly Cartella As String = Application.StartupPath
 
-    Public Function Percorso(nome As String) As String
-        Return Path.Combine(Cartella, nome)
-    End Function
+    ''' <summary>Technician functions off again, in memory and in Impostazioni.ini.</summary>
+    Public Sub Togli_Funzioni_Tecnico()
+        MENU_TECNICO = False
+        Scrivi_INI(Percorso_INI(), "MENU", "Tecnico", "False")
+    End Sub
 
     ''' <summary>Closes the running window without its exit question, and starts it again.</summary>
     Public Function Avvia() As Frm_Menu

@@ -22,7 +22,7 @@ Public Class SerialeTest
             f.BT_ApriCOM.PerformClick()
             Assert.Equal(Lingua_Sistema.MSG066 & " COM7 " & Lingua_Sistema.MSG068 & " (19200/8/N/1)", f.StatusBar_COM.Text)
             Assert.Contains("COM Aperta", f.TXT_LOG.Text)
-            Assert.Contains("Porta=COM7", File.ReadAllText(Percorso("Impostazioni.ini")))
+            Assert.Contains("Porta=COM7", File.ReadAllText(Percorso_INI()))
             f.BT_ApriCOM.PerformClick()
             Assert.Equal(Lingua_Sistema.MSG069, f.StatusBar_COM.Text)
             Assert.Equal(Lingua_Sistema.BT_COM_CONNETTI_INI, f.BT_ApriCOM.Text)
@@ -30,7 +30,7 @@ Public Class SerialeTest
         Finally
             Environment.SetEnvironmentVariable("COM7", Nothing)
             f.CMB_Baud.Text = "9600"
-            Scrivi_INI(Percorso("Impostazioni.ini"), "COM", "Porta", "COM1")
+            Scrivi_INI(Percorso_INI(), "COM", "Porta", "COM1")
         End Try
     End Sub
 
@@ -149,8 +149,7 @@ Public Class SerialeTest
             Assert.Equal(1, f.TabControl1.TabPages.Count)
             Assert.True(MONITOR_SERIALE)
         Finally
-            MENU_TECNICO = False
-            Scrivi_INI(Percorso("Impostazioni.ini"), "MENU", "Tecnico", "False")
+            Togli_Funzioni_Tecnico()
         End Try
     End Sub
 

@@ -25,9 +25,8 @@ Module Unita
     Private ReadOnly apricancello As New List(Of String)
     ' Every other setting as last set, by command name and input or output number.
     Private ReadOnly impostazioni As New Dictionary(Of String, String) From {
-        {"OSSP", "00"}, {"CHI", "3"}, {"TAC", "02"}, {"RIP", "0"}, {"PWR", "0"}, {"AVV", "0"}, {"ECHO", "0"},
-        {"FUN", "A"}, {"INT", "05"}, {"INC", "05"}, {"NOR", "21"}, {"ALLMIN", "-05"}, {"ALLMAX", "+30"},
-        {"TIM1", "05"}, {"TIM2", "05"}, {"SIC", "0"}, {"FIL", "0"}, {"DEV", "0"}, {"ATT", "50"}}
+        {"OSSP", "00"}, {"CHI", "3"}, {"PWR", "0"}, {"FUN", "A"}, {"NOR", "21"}, {"ALLMIN", "-05"}, {"ALLMAX", "+30"},
+        {"TIM1", "05"}, {"TIM2", "05"}, {"DEV", "0"}, {"ATT", "50"}}
     ' The thermostat: temperature read now and the lowest and highest since the last reset.
     Private ReadOnly temperatura As Double = 21.5
     Private minima As Double = 18, massima As Double = 24.5
@@ -77,15 +76,17 @@ Module Unita
         End SyncLock
     End Sub
 
-    ''' <summary>Every second: the call for a PC while there is none; every three: signal and battery.</summary>
+    ''' <summary>Every second: the call for a PC while there is none; every three: signal, battery and the monitor's status.</summary>
     Private Sub Segnali()
         Dim secondi As Integer
         Do
             Thread.Sleep(1000)
             secondi += 1
             If Not pc Then Invia("*/PC")
-            If secondi Mod 3 = 0 Then Invia("SIGQUAL  " & segnale & "%", "PWR " & tensione)
-            If monitor AndAlso secondi Mod 3 = 0 Then Invia(Stato())
+            If secondi Mod 3 = 0 Then
+                Invia("SIGQUAL  " & segnale & "%", "PWR " & tensione)
+                If monitor Then Invia(Stato())
+            End If
         Loop
     End Sub
 
