@@ -20,26 +20,26 @@ Public Class MenuTest
     <Fact>
     Sub Esci_con_Si_termina_il_programma()
         Chiudi()
-        Using p = Process.Start(New ProcessStartInfo("mono", "ConfiguratoreVELVATEC.exe") With {.WorkingDirectory = Cartella, .UseShellExecute = False})
-            Try
-                Dim menu = Xdotool("search --sync --onlyvisible --name ""^MenuStrip1$""").Split(CChar(vbLf))(0)
-                Xdotool("mousemove --window " & menu & " 30 10 click 1")
-                Dim messaggio = Xdotool("search --sync --onlyvisible --name ""^Chiudi...$""").Split(CChar(vbLf))(0)
-                Xdotool("mousemove --window " & messaggio & " 10 10 key Return")
-                Assert.True(p.WaitForExit(15000))
-            Finally
-                If Not p.HasExited Then p.Kill()
-            End Try
-        End Using
+        Dim p = Lancia(New ProcessStartInfo("mono", "ConfiguratoreVELVATEC.exe") With {.WorkingDirectory = Cartella, .UseShellExecute = False})
+        Try
+            Dim menu = Xdotool("search --sync --onlyvisible --name ""^MenuStrip1$""").Split(CChar(vbLf))(0)
+            Xdotool("mousemove --window " & menu & " 30 10 click 1")
+            Dim messaggio = Xdotool("search --sync --onlyvisible --name ""^Chiudi...$""").Split(CChar(vbLf))(0)
+            Xdotool("mousemove --window " & messaggio & " 10 10 key Return")
+            Assert.True(p.WaitForExit(15000))
+        Finally
+            If Not p.HasExited Then p.Kill()
+            p.Dispose()
+        End Try
     End Sub
 
     Private Function Xdotool(argomenti As String) As String
-        Using p = Process.Start(New ProcessStartInfo("timeout", "20 xdotool " & argomenti) With {.UseShellExecute = False, .RedirectStandardOutput = True})
-            Dim uscita = p.StandardOutput.ReadToEnd()
-            p.WaitForExit()
-            Assert.Equal(0, p.ExitCode)
-            Return uscita.Trim()
-        End Using
+        Dim p = Lancia(New ProcessStartInfo("timeout", "20 xdotool " & argomenti) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim uscita As String = p.StandardOutput.ReadToEnd()
+        p.WaitForExit()
+        Assert.Equal(0, p.ExitCode)
+        p.Dispose()
+        Return uscita.Trim()
     End Function
 
     <Fact>
@@ -64,9 +64,17 @@ Public Class MenuTest
     End Sub
 
     <Fact>
-    Sub Info_mostra_il_prodotto_e_la_storia_delle_versioni()
+    Sub Info_mostra_il_prodotto_il_sito_e_la_storia_delle_versioni()
         Dim f = Avvia()
         Dim storia As String = Nothing
+        ' The system's opener, here one that writes down the address it is given.
+        Dim apri = Path.Combine(Path.GetTempPath(), "apri")
+        Directory.CreateDirectory(apri)
+        File.Delete(Path.Combine(apri, "aperto"))
+        File.WriteAllText(Path.Combine(apri, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$1"" > " & apri & "/aperto" & vbLf)
+        Lancia(New ProcessStartInfo("chmod", "+x " & apri & "/xdg-open") With {.UseShellExecute = False}).WaitForExit()
+        Dim percorso = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", apri & ":" & percorso)
         QuandoAperta(Of Frm_About)(
             Sub(about)
                 ' My.Application.Info describes the entry assembly: here the test runner.
@@ -79,10 +87,14 @@ Public Class MenuTest
                         storia = agg.TXT_Info.Text
                         agg.BT_Ok.PerformClick()
                     End Sub)
+                Solleva(about.LinkLabel1, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(about.LinkLabel1.Links(0)))
                 Solleva(about.LogoPictureBox, "OnClick", EventArgs.Empty)
                 about.OKButton.PerformClick()
             End Sub)
         f.Tool_Info.PerformClick()
+        Environment.SetEnvironmentVariable("PATH", percorso)
+        Attendi(Function() File.Exists(Path.Combine(apri, "aperto")))
+        Assert.Equal("https://produttore.example", File.ReadAllText(Path.Combine(apri, "aperto")).Trim())
         Dim programma = FileVersionInfo.GetVersionInfo(GetType(Frm_Menu).Assembly.Location)
         Assert.Equal({"Configuratore VELVATEC", "4.0.0.0", "Produttore Esempio", "Copyright © Produttore Esempio"},
                      {programma.ProductName, programma.FileVersion, programma.CompanyName, programma.LegalCopyright})

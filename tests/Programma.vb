@@ -161,4 +161,12 @@ Module Programma
         controllo.GetType().GetMethod(metodo, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(controllo, {e})
     End Sub
 
+    ''' <summary>
+    ''' Starts a process through the runtime's own Process class, late bound: the program's stand-in
+    ''' (stubs/Process.vb), which tests see, takes the name System.Diagnostics.Process.
+    ''' </summary>
+    Public Function Lancia(avvio As ProcessStartInfo) As Object
+        Return GetType(ProcessStartInfo).Assembly.GetType("System.Diagnostics.Process").GetMethod("Start", {GetType(ProcessStartInfo)}).Invoke(Nothing, {avvio})
+    End Function
+
 End Module

@@ -6,14 +6,14 @@ Public Class UnitaDiProva
     Implements IDisposable
 
     Public ReadOnly Porta As Integer
-    Private ReadOnly processo As Process
+    Private ReadOnly processo As Object
 
     Public Sub New(modello As String, firmware As String)
         Dim libera As New TcpListener(IPAddress.Loopback, 0)
         libera.Start()
         Porta = CType(libera.LocalEndpoint, IPEndPoint).Port
         libera.Stop()
-        processo = Process.Start(New ProcessStartInfo("mono", "Unita.exe " & Porta & " " & modello & " " & firmware) With {
+        processo = Lancia(New ProcessStartInfo("mono", "Unita.exe " & Porta & " " & modello & " " & firmware) With {
             .WorkingDirectory = Cartella, .UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True, .RedirectStandardError = True})
         processo.StandardOutput.ReadLine()
         Environment.SetEnvironmentVariable("COM1", CStr(Porta))
