@@ -46,7 +46,7 @@ Partial Class Frm_Lista
         'List_Numeri
         '
         Me.List_Numeri.BackColor = System.Drawing.Color.Ivory
-        Me.List_Numeri.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.List_MasterPos, Me.List_MasterNumero, Me.List_MasterNome})
+        Me.List_Numeri.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.List_MasterPos, Me.List_MasterNome, Me.List_MasterNumero})
         Me.List_Numeri.ContextMenuStrip = Me.ContextMenuStrip1
         Me.List_Numeri.ForeColor = System.Drawing.SystemColors.WindowText
         Me.List_Numeri.FullRowSelect = True

@@ -158,6 +158,7 @@ Partial Public Class Frm_Menu
         Next
         CMB_NumeriTelefono_MasterPos.SelectedIndex = 0
 
+        CMB_Allarmi_TemperaturaMIN.Items.Clear()
         CMB_Allarmi_TemperaturaMAX.Items.Clear()
         For i = 99 To 1 Step -1
             riferimento = CStr(i)
@@ -212,6 +213,7 @@ Partial Public Class Frm_Menu
         CMB_Funzionamento_Inibizione_Caldaia.SelectedIndex = 5
         CMB_Funzionamento_Inibizione_Temp.SelectedIndex = 5
 
+        CMB_Funzionamento_Temperature_Mantenere.Items.Clear()
         For i = 0 To 99
             If i <= 9 Then
                 riferimento = "0" & CStr(i)

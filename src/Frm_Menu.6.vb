@@ -378,8 +378,8 @@ Partial Public Class Frm_Menu
                     Invio_Comando_Seriale(comando)
                     Aggiorna_LOG(15, "")
                 Else
-                    ' A declined write sets blocca, which skips the busy state at the end because
-                    ' nothing was sent.
+                    ' A declined write or delete sets blocca, which skips the busy state at the end
+                    ' because nothing was sent.
                     blocca = True
                 End If
             Else
@@ -391,6 +391,8 @@ Partial Public Class Frm_Menu
                 comando = "*/" & password & "-NUM" & TMP_Posizione & "/*"
                 Invio_Comando_Seriale(comando)
                 Aggiorna_LOG(16, "")
+            Else
+                blocca = True
             End If
         End If
         If RD_NumeriTelefono_MasterRichiedi.Checked = True Then 'controlla se abbiamo spuntato richiesta
@@ -437,6 +439,8 @@ Partial Public Class Frm_Menu
                     comando = "*/" & password & "-DAC" & TMP_Numero & "/*"
                     Invio_Comando_Seriale(comando)
                     Aggiorna_LOG(18, "")
+                Else
+                    blocca = True
                 End If
             Else
                 numeroerrato = True

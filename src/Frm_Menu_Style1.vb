@@ -644,10 +644,11 @@ Partial Public Class Frm_Menu
                         For conta = 1 To rx_seriale.Length
                             MEX_String_Num = ""
 
-                            ' Only the SMS flag is read for this command; the call box stays
-                            ' cleared.
                             If Mid(rx_seriale, conta, 1) = "S" Then
                                 ptr_IN1.Checked = True
+                            End If
+                            If Mid(rx_seriale, conta, 1) = "V" Then
+                                ptr_IN2.Checked = True
                             End If
                         Next
                     End If

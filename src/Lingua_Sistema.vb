@@ -518,7 +518,6 @@ Module Lingua_Sistema
         TAB_LIMITEAVVISI_INI = INI.FileINI.Read(PERCORSO_LINGUA, "TAB", "LimiteAvvisi", "Limite Avvisi")
         TAB_TESTOSMS_INI = INI.FileINI.Read(PERCORSO_LINGUA, "TAB", "TestoSMS", "Testo SMS")
         TAB_FUNZIONI_INI = INI.FileINI.Read(PERCORSO_LINGUA, "TAB", "Funzioni", "Funzionamento")
-        TAB_FUNZIONI_INI = INI.FileINI.Read(PERCORSO_LINGUA, "TAB", "Power", "Mancanza Alim.")
         TAB_MASTER_INI = INI.FileINI.Read(PERCORSO_LINGUA, "TAB", "Master", "Numeri Master")
         TAB_APRICANCELLO_INI = INI.FileINI.Read(PERCORSO_LINGUA, "TAB", "Apricancello", "Numeri Apricancello")
         TAB_SISTEMA_INI = INI.FileINI.Read(PERCORSO_LINGUA, "TAB", "Sistema", "Stato Sistema")

@@ -46,6 +46,10 @@ Public Class NumeriTest
 
         f.RD_NumeriTelefono_MasterCanc.Checked = True
         f.CMB_NumeriTelefono_MasterPos.Text = "1"
+        Rispondi("No")
+        f.BT_NumeriTelefono_MasterEsegui.PerformClick()
+        Assert.False(f.Timer_Invio.Enabled)
+        Assert.Equal(0, f.ProgressBar.Value)
         Rispondi("Yes", testi)
         Premi(f.BT_NumeriTelefono_MasterEsegui)
         Assert.Equal({"", "+393331234567", "", "", "", "", "", ""}, Colonna(f.List_Master, 1))
@@ -113,6 +117,10 @@ Public Class NumeriTest
         Assert.Equal({"Cancello grande"}, Colonna(f.List_Apricancello, 1))
 
         f.RD_NumeriTelefono_ApricancelloCanc.Checked = True
+        Rispondi("No")
+        f.BT_NumeriTelefono_ApricancelloEsegui.PerformClick()
+        Assert.False(f.Timer_Invio.Enabled)
+        Assert.Equal(0, f.ProgressBar.Value)
         Rispondi("Yes")
         Premi(f.BT_NumeriTelefono_ApricancelloEsegui)
         f.RD_NumeriTelefono_ApricancelloRichiedi.Checked = True
@@ -134,13 +142,15 @@ Public Class NumeriTest
             c.Checked = False
         Next
         f.CHK_Avvisi_Chiamata2.Checked = True
+        f.CHK_Avvisi_Chiamata3.Checked = True
         f.RD_Avvisi_ChiamataAttiva.Checked = True
         Premi(f.BT_Avvisi_ChiamataEsegui)
+        Assert.Equal({False, True, True}, chiamate.Select(Function(c) c.Checked))
         For Each c In sms.Concat(chiamate)
             c.Checked = False
         Next
         Premi(f.BT_Avvisi_Esegui)
-        Assert.Equal({True, False, True, False, True, False}, sms.Concat(chiamate).Select(Function(c) c.Checked))
+        Assert.Equal({True, False, True, False, True, True}, sms.Concat(chiamate).Select(Function(c) c.Checked))
 
         f.CHK_Avvisi_ReteRichiesta.Checked = False
         f.RD_Avvisi_ReteAttiva.Checked = True

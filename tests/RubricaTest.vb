@@ -46,14 +46,16 @@ Public Class RubricaTest
     <Fact>
     Sub Il_menu_Database_elenca_ogni_riga()
         Dim f = Avvia_Con("Mario Rossi|+393331111111", "Anna Bianchi|+393332222222")
-        Dim viste As String() = Nothing
+        Dim viste As String() = Nothing, colonna_nomi = ""
         QuandoAperta(Of Frm_Lista)(
             Sub(l)
                 viste = Righe(l.List_Numeri)
+                colonna_nomi = l.List_Numeri.Columns(1).Text
                 l.BT_Esci.PerformClick()
             End Sub)
         f.Database.PerformClick()
         Assert.Equal({Id("+393331111111") & "|Mario Rossi|+393331111111", Id("+393332222222") & "|Anna Bianchi|+393332222222"}, viste)
+        Assert.Equal("Nominativo", colonna_nomi)
     End Sub
 
     <Fact>

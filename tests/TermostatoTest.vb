@@ -28,6 +28,10 @@ Public Class TermostatoTest
     <Fact>
     Sub Funzionamento_modo_tempi_temperature_e_soglie()
         Dim f = Connetti("VELVATEC139")
+        Assert.Equal("Funzionamento", f.Tab_Funz.Text)
+        Assert.Equal("+08 °C", f.CMB_Allarmi_TemperaturaMIN.Text)
+        Assert.Equal("21", f.CMB_Funzionamento_Temperature_Mantenere.Text)
+        Assert.DoesNotContain("Minima", f.CMB_Allarmi_TemperaturaMIN.Items.Cast(Of String).Concat(f.CMB_Funzionamento_Temperature_Mantenere.Items.Cast(Of String)))
         Imposta(f)
         f.CMB_Funzionamento_Modalita_Modo.SelectedIndex = 0
         f.RD_Funzionamento_Modalita_Richiedi.Checked = True
