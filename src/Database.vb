@@ -41,7 +41,7 @@ Module Database
         Connessione.Close()
     End Sub
 
-    Public Sub Conn_Distruggi(Connessione As OleDbConnection)
+    Public Sub Conn_Distruggi(ByRef Connessione As OleDbConnection)
 
         Connessione = Nothing
     End Sub
@@ -84,6 +84,7 @@ Module Database
             contatore = contatore + 1
         End While
         leggi.Close()
+        Connessione.Close()
         Return contatore
 
     End Function
@@ -100,6 +101,7 @@ Module Database
         Dim Comando As New OleDbCommand(STSQL, Connessione)
         Connessione.Open()
         Comando.ExecuteNonQuery()
+        Connessione.Close()
 
         Return False
 L0:     Return True
@@ -116,6 +118,7 @@ L0:     Return True
         Dim Comando As New OleDbCommand(STSQL, Connessione)
         Connessione.Open()
         Comando.ExecuteNonQuery()
+        Connessione.Close()
 
         Return False
 L0:     Return True
@@ -133,6 +136,7 @@ L0:     Return True
         Dim Comando As New OleDbCommand(STSQL, Connessione)
         Connessione.Open()
         Comando.ExecuteNonQuery()
+        Connessione.Close()
 
         Return False
 L0:     Return True

@@ -39,6 +39,7 @@ Public NotInheritable Class Frm_About
         ' over this dialog.
         Dim Frm_agg As New Frm_Aggiornamenti
         Frm_agg.ShowDialog()
+        Frm_agg.Dispose()
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked

@@ -54,7 +54,7 @@ Public Class Frm_Aggiornamenti
     ''' </summary>
     Private Sub Aggiorna_Lingua()
         ' ************* Aggiorna linguaggio ************* '
-        BT_Ok.Text = " & " & Lingua_Sistema.BT_SCHEDA_ANNULLA
+        BT_Ok.Text = "&" & Lingua_Sistema.BT_SCHEDA_ANNULLA
     End Sub
 
 End Class

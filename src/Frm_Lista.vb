@@ -46,6 +46,7 @@ Public Class Frm_Lista
             Riga = Riga + 1
         Loop
         DR.Close()
+        Connessione.Close()
         Return Riga
     End Function
     Private Sub BT_Aggiorna_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_Aggiorna.Click
@@ -68,6 +69,7 @@ Public Class Frm_Lista
         BT_Annulla.Enabled = True
         BT_Salva.Enabled = True
         ' This needs a selected row. The menu item is enabled only while one is selected.
+        Fun_Posizione = List_Numeri.SelectedItems(0).SubItems(0).Text
         Fun_Nome = List_Numeri.SelectedItems(0).SubItems(1).Text
         Fun_Numero = List_Numeri.SelectedItems(0).SubItems(2).Text
         TXT_Nome.Text = Fun_Nome
@@ -143,10 +145,10 @@ Public Class Frm_Lista
                 Nuovo_Numero = TXT_Numero.Text
                 Database.Conn_Crea(CONN)
                 Database.Conn_Percorso(CONN, Path_Database)
-                ' The row is found by its old number in Fun_Numero, so every row sharing that
-                ' number gets the new values. Doubled quotes keep apostrophes in names inside the
-                ' SQL literal.
-                Risultato = Database.RS_Aggiorna(RS, CONN, "UPDATE Utente SET Nominativo='" & Replace(Nuovo_Nome, "'", "''") & "', Numero='" & Replace(Nuovo_Numero, "'", "''") & "' WHERE Numero='" & Replace(Fun_Numero, "'", "''") & "'")
+                ' The row is found by its ID in the Pos. column, as for ELIMINA, so another row
+                ' with the same number keeps its values. Doubled quotes keep apostrophes in names
+                ' inside the SQL literal.
+                Risultato = Database.RS_Aggiorna(RS, CONN, "UPDATE Utente SET Nominativo='" & Replace(Nuovo_Nome, "'", "''") & "', Numero='" & Replace(Nuovo_Numero, "'", "''") & "' WHERE ID=" & Val(Fun_Posizione))
             Case "INSERISCI"
                 Nuovo_Nome = TXT_Nome.Text
                 Nuovo_Numero = TXT_Numero.Text

@@ -249,6 +249,7 @@ Partial Public Class Frm_Menu
 
         CMB_MasterSlave_Tipo.SelectedIndex = 0
         CMB_MasterSlave_Tempo.Items.Clear()
+        CMB_MasterSlave_TempoUscita.Items.Clear()
         For i = 1 To 99
             If i < 10 Then
                 CMB_MasterSlave_Tempo.Items.Add("0" + CStr(i))

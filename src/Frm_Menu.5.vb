@@ -13,11 +13,11 @@ Partial Public Class Frm_Menu
         Dim minuti As String = "00"
         Dim secondi As String = "00"
 
-        ' Now is read three times, so a second that ticks between reads can mix values. For
-        ' example, a read at 10:59:59.999 followed by 11:00:00 gives "10.00.00".
-        ora = Now.Hour.ToString("00")
-        minuti = Now.Minute.ToString("00")
-        secondi = Now.Second.ToString("00")
+        ' Now is read once, so the three fields come from the same instant.
+        Dim adesso As Date = Now
+        ora = adesso.Hour.ToString("00")
+        minuti = adesso.Minute.ToString("00")
+        secondi = adesso.Second.ToString("00")
 
         ' The stamp is two digits per field joined by dots, e.g. 9:05:03 gives "09.05.03".
         ora_temp = ora & "." & minuti & "." & secondi
@@ -385,10 +385,9 @@ Partial Public Class Frm_Menu
         password_old = TXT_PasswordOLD.Text
         password_new = TXT_PasswordNEW.Text
 
-        ' The new password must be exactly five characters and pass IsNumeric. IsNumeric also
-        ' accepts forms such as "-1234" or "1.5E3".
+        ' The new password must be exactly five digits.
         If password_new.Length = 5 Then
-            If (IsNumeric(password_new) = True) Then
+            If (password_new Like "#####") Then
                 ' The command is authenticated with the current password. The new one is only kept
                 ' in PWD_TEMP, and password is not changed here.
                 comando = "*/" & password & "-PWD" & password_new & "/*"

@@ -237,10 +237,9 @@ Partial Public Class Frm_Menu
     End Sub
 
     Private Sub BT_PasswordConfig_Conferma_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BT_PasswordConfig_Conferma.Click
-        ' Only five characters accepted by IsNumeric pass; any other input is ignored without a
-        ' message, and the password changes only after Yes. Every later frame embeds the new
-        ' value.
-        If TXT_PasswordConfig.Text.Length = 5 And IsNumeric(TXT_PasswordConfig.Text) Then
+        ' Only five digits pass; any other input is ignored without a message, and the password
+        ' changes only after Yes. Every later frame embeds the new value.
+        If TXT_PasswordConfig.Text.Length = 5 And TXT_PasswordConfig.Text Like "#####" Then
             If MsgBox(Lingua_Sistema.MSG168 & " '" & TXT_PasswordConfig.Text & "' " & Lingua_Sistema.MSG169 & vbCr & Lingua_Sistema.MSG170, _
                             MsgBoxStyle.YesNo + MsgBoxStyle.Question, Lingua_Sistema.MSG171) = MsgBoxResult.Yes Then
                 password = TXT_PasswordConfig.Text

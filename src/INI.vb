@@ -23,14 +23,14 @@ Module INI
             Dim _Ini_Error As String = ""
             Length = GetPrivateProfileString(Section, Key, "", Value, Value.Length, Filename)
             ' Zero means the key is missing or empty, so the default is written and read back; an
-            ' empty default still ends in an exception.
+            ' empty default is returned empty.
             If Length = 0 Then
                 ' Write throws its own IniException if the file cannot be written.
                 Write(Filename, Section, Key, Default_Value)
                 Length = GetPrivateProfileString(Section, Key, "", Value, Value.Length, Filename)
                 _Ini_Error = "Impossibile eseguire l'operazione: la sezione o la chiave sono errate oppure l'accesso al file non è consentito"
             End If
-            If Length = 0 Then
+            If Length = 0 And Default_Value <> "" Then
                 Throw New IniException(_Ini_Error)
             End If
             ' Length counts only the copied characters, so this drops the padding spaces.

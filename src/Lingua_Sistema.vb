@@ -562,7 +562,7 @@ Module Lingua_Sistema
         LBL15 = INI.FileINI.Read(PERCORSO_LINGUA, "LABEL", "LBL15", "Tempo:")
         LBL18 = INI.FileINI.Read(PERCORSO_LINGUA, "LABEL", "LBL18", "Tempo Attivazione Relè:")
         LBL67 = INI.FileINI.Read(PERCORSO_LINGUA, "LABEL", "LBL67", "Richiesta stato attuale degli ingressi e uscite presenti sull'unità di telecontrollo.")
-        LBL70 = INI.FileINI.Read(PERCORSO_LINGUA, "LABEL", "LBL79", "In questa sezione è possibile associare ad un ingresso un'uscita, in questo modo, se l'ingresso va in allarme anche l'uscita viene attivata.")
+        LBL70 = INI.FileINI.Read(PERCORSO_LINGUA, "LABEL", "LBL70", "In questa sezione è possibile associare ad un ingresso un'uscita, in questo modo, se l'ingresso va in allarme anche l'uscita viene attivata.")
         LBL68 = INI.FileINI.Read(PERCORSO_LINGUA, "LABEL", "LBL68", "Uscita:")
         LBL69 = INI.FileINI.Read(PERCORSO_LINGUA, "LABEL", "LBL69", "Ingresso:")
         LBL52 = INI.FileINI.Read(PERCORSO_LINGUA, "LABEL", "LBL52", "Relè 1:")

@@ -13,7 +13,7 @@ Public Class LoginForm
 
         If pwd_string.Length = 5 Then
 
-            If IsNumeric(pwd_string) Then
+            If pwd_string Like "#####" Then
 
 
                 password = pwd_string

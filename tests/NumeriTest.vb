@@ -114,6 +114,7 @@ Public Class NumeriTest
         f.TXT_NomeApricancello.Text = "Cancello grande"
         Rispondi("OK")
         Premi(f.BT_SalvaApricancello)
+        Assert.Equal({"+393339999999"}, Colonna(f.List_Apricancello, 0))
         Assert.Equal({"Cancello grande"}, Colonna(f.List_Apricancello, 1))
 
         f.RD_NumeriTelefono_ApricancelloCanc.Checked = True

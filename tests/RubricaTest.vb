@@ -68,11 +68,10 @@ Public Class RubricaTest
             Sub(l)
                 l.Tool_Inserisci.PerformClick()
                 l.TXT_Nome.Text = "Luca D'Amico"
-                l.TXT_Numero.Text = "+393334444444"
+                l.TXT_Numero.Text = "+393331111111"
                 Rispondi("OK", testi)
                 l.BT_Salva.PerformClick()
                 passi.Add(Righe(l.List_Numeri))
-                luca = Id("+393334444444")
 
                 l.List_Numeri.Items(0).Selected = True
                 l.Tool_Modifica.PerformClick()
@@ -81,6 +80,7 @@ Public Class RubricaTest
                 Rispondi("OK", testi)
                 l.BT_Salva.PerformClick()
                 passi.Add(Righe(l.List_Numeri))
+                luca = Id("+393331111111")
 
                 l.List_Numeri.Items(1).Selected = True
                 Rispondi("Yes", testi)
@@ -102,14 +102,14 @@ Public Class RubricaTest
             End Sub)
         f.Database.PerformClick()
         Dim mario = Id("+393335555555")
-        Assert.Equal({mario & "|Mario Rossi|+393331111111", luca & "|Luca D'Amico|+393334444444"}, passi(0))
-        Assert.Equal({mario & "|Mario Verdi|+393335555555", luca & "|Luca D'Amico|+393334444444"}, passi(1))
+        Assert.Equal({mario & "|Mario Rossi|+393331111111", luca & "|Luca D'Amico|+393331111111"}, passi(0))
+        Assert.Equal({mario & "|Mario Verdi|+393335555555", luca & "|Luca D'Amico|+393331111111"}, passi(1))
         Assert.Equal({mario & "|Mario Verdi|+393335555555"}, passi(2))
         Assert.Empty(passi(3))
         Assert.Equal(passi(2), passi(4))
         Assert.Equal(Lingua_Sistema.MSG174, testi(0))
         Assert.Equal(Lingua_Sistema.MSG174, testi(1))
-        Assert.StartsWith(Lingua_Sistema.MSG176 & " '+393334444444'", testi(2))
+        Assert.StartsWith(Lingua_Sistema.MSG176 & " '+393331111111'", testi(2))
         Assert.Equal({Lingua_Sistema.MSG174, Lingua_Sistema.MSG175}, testi.Skip(3))
 
         ' A new start of the program finds the rows again.

@@ -101,6 +101,11 @@ Public Class TermostatoTest
     <Fact>
     Sub Master_Slave_tipo_attesa_e_tempo_uscita()
         Dim f = Connetti("VELVATEC138")
+        ' Connecting again fills the lists again, in place of what they held.
+        f.BT_ApriCOM.PerformClick()
+        f.BT_ApriCOM.PerformClick()
+        Attendi(Function() f.TabControl1.TabPages.Count > 1 AndAlso f.ProgressBar.Value = 0, 20)
+        Assert.Equal(99, f.CMB_MasterSlave_TempoUscita.Items.Count)
         f.CMB_MasterSlave_Tipo.SelectedIndex = 1
         Premi(f.BT_MasterSlave_Tipo_Esegui)
         f.CMB_MasterSlave_Tipo.SelectedIndex = 0
