@@ -275,7 +275,7 @@ Partial Public Class Frm_Menu
 
 
     'Impostazioni gruppo "Avvisi" : ECHO
-    Private Sub BT_Avvisi_Echo_Esegui_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_Avvisi_Echo_Esegui.Click
+    Private Sub BT_Avvisi_Echo_Esegui_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_Avvisi_Echo_Esegui.Click
         If RD_Avvisi_Echo_Attiva.Checked = True Then
             ' Turning echo off sends the number "0". Any other value comes from the combo.
             comando = "*/" & password & "-ECHO:" & CMB_Avvisi_Echo_Numero.Text & "/*"
@@ -620,7 +620,7 @@ Partial Public Class Frm_Menu
         Configuratore_VELVATEC.Database.RS_Cancella(Configuratore_VELVATEC.Database.RS, Configuratore_VELVATEC.Database.CONN, "DELETE * FROM Utente WHERE Numero='" & Replace(NUM, "'", "''") & "'")
     End Function
 
-    Private Sub Database_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Database.Click
+    Private Sub Database_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Database.Click
         ' The list form is shown modally, so this form waits until it is closed.
         Frm_Lista.ShowDialog()
     End Sub

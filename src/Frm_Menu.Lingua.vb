@@ -378,7 +378,7 @@ Partial Public Class Frm_Menu
     ''' RD_MancanzaAlim_ReteAttiva is checked. Any other state, including neither radio button
     ''' checked, sends "0" with the MSG139 text.
     ''' </summary>
-    Private Sub BT_MancanzaAlim_Rete_Esegui_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_MancanzaAlim_ReteOnOff_Esegui.Click
+    Private Sub BT_MancanzaAlim_ReteOnOff_Esegui_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_MancanzaAlim_ReteOnOff_Esegui.Click
         Dim Testo As String = ""
         Dim Dato As String = ""
 

@@ -484,7 +484,7 @@ Partial Public Class Frm_Menu
         BT_LOG_esteso.Enabled = False
     End Sub
 
-    Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tool_Info.Click
+    Private Sub Tool_Info_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tool_Info.Click
         Frm_About.ShowDialog()
     End Sub
 
