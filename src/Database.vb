@@ -12,9 +12,6 @@ Module Database
 
 #End Region
 
-    Private stringasql As String
-    Private stringaconn As String
-
 #End Region
 
 #Region "Funzioni e procedure"
@@ -97,7 +94,6 @@ Module Database
 
         On Error GoTo L0
 
-        Dim errore As String = ""
         Dim Comando As New OleDbCommand(STSQL, Connessione)
         Connessione.Open()
         Comando.ExecuteNonQuery()
@@ -114,7 +110,6 @@ L0:     Return True
 
         On Error GoTo L0
 
-        Dim errore As String = ""
         Dim Comando As New OleDbCommand(STSQL, Connessione)
         Connessione.Open()
         Comando.ExecuteNonQuery()
@@ -132,7 +127,6 @@ L0:     Return True
 
         On Error GoTo L0
 
-        Dim errore As String = ""
         Dim Comando As New OleDbCommand(STSQL, Connessione)
         Connessione.Open()
         Comando.ExecuteNonQuery()

@@ -24,11 +24,10 @@ Public Class Frm_Lista
 
 
     Private Sub Aggiorna_Lista()
-        Dim ROW As Integer
         List_Numeri.Items.Clear()
         Database.Conn_Crea(CONN)
         Database.Conn_Percorso(CONN, Path_Database)
-        ROW = RS_Visualizza(RS, CONN, "SELECT * FROM Utente")
+        RS_Visualizza(RS, CONN, "SELECT * FROM Utente")
     End Sub
     Public Function RS_Visualizza(ByVal Recordset As OleDb.OleDbCommand, ByVal Connessione As OleDb.OleDbConnection, ByVal STSQL As String) As Integer
         Dim Comando As OleDb.OleDbCommand

@@ -378,11 +378,9 @@ Partial Public Class Frm_Menu
         ' COMANDO PER IMPOSTARE UNA NUOVA PASSWORD SUL DISPOSITIVO
         ' ****************************************************************
 
-        Dim password_old As String
         Dim password_new As String
         Dim errore As Boolean = False
 
-        password_old = TXT_PasswordOLD.Text
         password_new = TXT_PasswordNEW.Text
 
         ' The new password must be exactly five digits.

@@ -16,15 +16,11 @@ Partial Public Class Frm_Menu
         Dim valuta As String
         Dim MEX_String_Num As String
         Dim dato_temp As String
-        Dim dati_out(10) As String
         Dim appoggio As String = ""
         Dim conta As Integer
         Dim DATO_SISTEMA As Double
-        Dim config_messaggio As String
-        Dim riga As String
         Dim ptr_IN1, ptr_IN2 As System.Windows.Forms.CheckBox
 
-        config_messaggio = ""
         MEX_String_Num = ""
 
         'AGGIUNGO AL LOG VISTA TECNICO
@@ -50,14 +46,14 @@ Partial Public Class Frm_Menu
                     If MONITOR_SERIALE = False Then
                         MEX_PC += 1
                         If Disp_Rilevato = False Then
-                            Aggiorna_LOG(60, CStr((3 - MEX_PC) * 2 + 2))
+                            Aggiorna_LOG(60, CStr((MEX_PC_NUM - MEX_PC) * 2 + 2))
                             Disp_Rilevato = True
                         End If
                     Else
                         MEX_PC = 0
                     End If
 
-                    If MEX_PC >= 3 Then
+                    If MEX_PC >= MEX_PC_NUM Then
                         MEX_PC = 0
                         If MONITOR_SERIALE = False Then
                             If richiesto_nome = False Then
@@ -163,7 +159,7 @@ Partial Public Class Frm_Menu
             DATO_SISTEMA = Val(Mid(rx_seriale, 5))
             ' A Double divided by a Decimal gives a Double here, so the rounding below works on a
             ' Double.
-            DATO_SISTEMA = CDbl(DATO_SISTEMA / num1)
+            DATO_SISTEMA = DATO_SISTEMA / num1
             DATO_SISTEMA = Math.Round(DATO_SISTEMA, 2)
             ' CStr follows the current culture, so the decimal separator may be a comma.
             LBL_Info_Tensione.Text = CStr(DATO_SISTEMA) & "V"

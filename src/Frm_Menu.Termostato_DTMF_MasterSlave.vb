@@ -589,10 +589,8 @@ Partial Public Class Frm_Menu
         Dim INDICE As Integer
         Dim TMP_NUM(10), TMP_NOME As String
         Dim Nome As String
-        Dim CHIAVE As Integer
 
         Nome = ""
-        CHIAVE = 0
 
         'Acquisizione numeri presenti in lista
         For INDICE = 0 To 7
@@ -730,11 +728,9 @@ Partial Public Class Frm_Menu
         Dim INDICE As Integer
         Dim TMP_NUM(10), TMP_NOME As String
         Dim Nome As String
-        Dim CHIAVE As Integer
         Dim righe As Integer = List_Apricancello.Items.Count
 
         Nome = ""
-        CHIAVE = 0
 
         'Acquisizione numeri presenti in lista
         ReDim TMP_NUM(righe)

@@ -19,7 +19,6 @@ Module INI
             ' than 254 characters come back cut short.
             Dim Value As String = New String(" "c, 255)
             Dim Length As Integer
-            Dim Result As String
             Dim _Ini_Error As String = ""
             Length = GetPrivateProfileString(Section, Key, "", Value, Value.Length, Filename)
             ' Zero means the key is missing or empty, so the default is written and read back; an
@@ -34,8 +33,7 @@ Module INI
                 Throw New IniException(_Ini_Error)
             End If
             ' Length counts only the copied characters, so this drops the padding spaces.
-            Result = Value.Substring(0, Length)
-            Return Result
+            Return Value.Substring(0, Length)
         End Function
 
         'scrive nel file ini selezionato, nella sezione selezionata, la chiave selezionata e un suo valore specifico
