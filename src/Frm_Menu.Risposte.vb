@@ -153,13 +153,13 @@ Partial Public Class Frm_Menu
         If Mid(rx_seriale, 1, 4) = "PWR " Then
             ' Divisor for the raw battery reading. For example, 500 / 43.333 = 11.538, rounded to
             ' 11.54 and shown as 11.54V.
-            Dim num1 As Decimal = 43.3333333333333D
+            Dim divisore As Decimal = 43.3333333333333D
             ' Val reads digits up to the first non-numeric character; with no digits the result is
             ' 0 and the label shows 0V.
             DATO_SISTEMA = Val(Mid(rx_seriale, 5))
             ' A Double divided by a Decimal gives a Double here, so the rounding below works on a
             ' Double.
-            DATO_SISTEMA = DATO_SISTEMA / num1
+            DATO_SISTEMA = DATO_SISTEMA / divisore
             DATO_SISTEMA = Math.Round(DATO_SISTEMA, 2)
             ' CStr follows the current culture, so the decimal separator may be a comma.
             LBL_Info_Tensione.Text = CStr(DATO_SISTEMA) & "V"
