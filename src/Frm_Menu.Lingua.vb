@@ -409,7 +409,6 @@ Partial Public Class Frm_Menu
     End Sub
 
     Private Sub BT_MancanzaAlim_ReteRichiedi_Esegui_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_MancanzaAlim_ReteRichiedi_Esegui.Click
-
         ' Without CHK_MancanzaAlim_ReteStato checked the click does nothing at all: nothing is
         ' sent, logged or flagged, and T_Richiesta keeps its previous value.
         If CHK_MancanzaAlim_ReteStato.Checked Then
